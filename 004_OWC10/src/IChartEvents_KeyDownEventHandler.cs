@@ -1,0 +1,11 @@
+namespace OWC10
+{
+    using OWC10;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Shift carries the modifier-key state alongside KeyCode.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void IChartEvents_KeyDownEventHandler(int KeyCode, int Shift);
+}
