@@ -28,10 +28,10 @@ Partial Class InterpolateGrids
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Start = New System.Windows.Forms.DateTimePicker
         Me.Finish = New System.Windows.Forms.DateTimePicker
-        Me.Father = New Bradavo_Base.ReadFile
-        Me.FatherGrid = New Bradavo_Base.ReadFile
-        Me.SonOutput = New Bradavo_Base.ReadFile
-        Me.SonGrid = New Bradavo_Base.ReadFile
+        Me.Father = New Mohid_Base.ReadFile
+        Me.FatherGrid = New Mohid_Base.ReadFile
+        Me.SonOutput = New Mohid_Base.ReadFile
+        Me.SonGrid = New Mohid_Base.ReadFile
         Me.GroupMethod = New System.Windows.Forms.GroupBox
         Me.Spline2D = New System.Windows.Forms.RadioButton
         Me.Bilinear = New System.Windows.Forms.RadioButton
@@ -228,11 +228,11 @@ Partial Class InterpolateGrids
     End Sub
 
     Friend WithEvents Start As System.Windows.Forms.DateTimePicker
-    Friend WithEvents Father As Bradavo_Base.ReadFile
-    Friend WithEvents FatherGrid As Bradavo_Base.ReadFile
-    Friend WithEvents SonOutput As Bradavo_Base.ReadFile
+    Friend WithEvents Father As Mohid_Base.ReadFile
+    Friend WithEvents FatherGrid As Mohid_Base.ReadFile
+    Friend WithEvents SonOutput As Mohid_Base.ReadFile
     Friend WithEvents LabelStart As System.Windows.Forms.Label
-    Friend WithEvents SonGrid As Bradavo_Base.ReadFile
+    Friend WithEvents SonGrid As Mohid_Base.ReadFile
     Friend WithEvents GroupMethod As System.Windows.Forms.GroupBox
     Friend WithEvents Finish As System.Windows.Forms.DateTimePicker
     Friend WithEvents Spline2D As System.Windows.Forms.RadioButton

@@ -1,4 +1,4 @@
-Imports Bradavo_Base
+Imports Mohid_Base
 
 
 Public Class InterpolateGrids

@@ -1238,7 +1238,7 @@ namespace OWC10
 
 		public void Dispose()
 		{
-			Finalize();
+			ReleaseConnectionPoint();
 			// Suppressing finalization after the explicit call keeps the garbage collector from
 			// running finalization a second time for this object.
 			System.GC.SuppressFinalize(this);

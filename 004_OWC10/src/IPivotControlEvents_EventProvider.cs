@@ -1969,7 +1969,7 @@ namespace OWC10
         {
             // Runs the finalization logic at once. SuppressFinalize then keeps the garbage
             // collector from running it a second time for this instance.
-            Finalize();
+            ReleaseConnectionPoint();
             System.GC.SuppressFinalize(this);
         }
     }

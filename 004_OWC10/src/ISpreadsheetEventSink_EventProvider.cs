@@ -68,7 +68,7 @@ namespace OWC10
 
 		public void Dispose()
 		{
-			Finalize();
+			ReleaseConnectionPoint();
 			// Keeps the runtime from also queuing this object's finalizer after the explicit call
 			// above.
 			GC.SuppressFinalize(this);

@@ -46,12 +46,11 @@ namespace OWC10 {
         /// rather than a local.
         /// </summary>
         public int m_dwCookie;
-        public void BeforeScreenTip(ByRef tipText, object sourceObject) {
+        public void BeforeScreenTip(ref object tipText, object sourceObject) {
             if (m_BeforeScreenTipDelegate != null) {
-                // The ByRef arguments are handed to the delegate unchanged. Any value the handler
-                // writes into them, such as replacement tip text, goes back to the component
-                // through that same object.
-                m_BeforeScreenTipDelegate(tipText, sourceObject);
+                // The ref arguments are handed on by reference. Any value the handler writes into
+                // them, such as replacement tip text, goes back to the component.
+                m_BeforeScreenTipDelegate(ref tipText, sourceObject);
                 return;
             }
         }
@@ -60,29 +59,29 @@ namespace OWC10 {
         /// order the component supplies them. A handler that wants to reject or adjust the edit has
         /// to write through the ByRef values, since this method returns nothing.
         /// </summary>
-        public void EndEdit(bool accept, ByRef finalValue, ByRef cancel, ByRef errorDescription) {
+        public void EndEdit(bool accept, ref object finalValue, ref object cancel, ref object errorDescription) {
             if (m_EndEditDelegate != null) {
-                m_EndEditDelegate(accept, finalValue, cancel, errorDescription);
+                m_EndEditDelegate(accept, ref finalValue, ref cancel, ref errorDescription);
                 return;
             }
         }
         /// <summary>
         /// All seven arguments are passed on as they are. The handler can set initialValue,
-        /// arrowMode, caretPosition and cancel through their ByRef wrappers before editing begins.
+        /// arrowMode, caretPosition and cancel through their ref parameters before editing begins.
         /// </summary>
-        public void StartEdit(object selection, object activeObject, ByRef initialValue, ByRef arrowMode, ByRef caretPosition, ByRef cancel, ByRef errorDescription) {
+        public void StartEdit(object selection, object activeObject, ref object initialValue, ref object arrowMode, ref object caretPosition, ref object cancel, ref object errorDescription) {
             if (m_StartEditDelegate != null) {
-                m_StartEditDelegate(selection, activeObject, initialValue, arrowMode, caretPosition, cancel, errorDescription);
+                m_StartEditDelegate(selection, activeObject, ref initialValue, ref arrowMode, ref caretPosition, ref cancel, ref errorDescription);
                 return;
             }
         }
         /// <summary>
-        /// Setting cancel through its ByRef wrapper is the only way a handler can affect the menu
+        /// Setting cancel through its ref parameter is the only way a handler can affect the menu
         /// decision, because the method itself returns nothing.
         /// </summary>
-        public void BeforeContextMenu(int x, int y, ByRef menu, ByRef cancel) {
+        public void BeforeContextMenu(int x, int y, ref object menu, ref object cancel) {
             if (m_BeforeContextMenuDelegate != null) {
-                m_BeforeContextMenuDelegate(x, y, menu, cancel);
+                m_BeforeContextMenuDelegate(x, y, ref menu, ref cancel);
                 return;
             }
         }
@@ -90,21 +89,21 @@ namespace OWC10 {
         /// The Before* key events carry a ByRef cancel and the plain key events below do not. Only
         /// the Before* handlers can suppress a keystroke.
         /// </summary>
-        public void BeforeKeyPress(int keyAscii, ByRef cancel) {
+        public void BeforeKeyPress(int keyAscii, ref object cancel) {
             if (m_BeforeKeyPressDelegate != null) {
-                m_BeforeKeyPressDelegate(keyAscii, cancel);
+                m_BeforeKeyPressDelegate(keyAscii, ref cancel);
                 return;
             }
         }
-        public void BeforeKeyUp(int keyCode, int shift, ByRef cancel) {
+        public void BeforeKeyUp(int keyCode, int shift, ref object cancel) {
             if (m_BeforeKeyUpDelegate != null) {
-                m_BeforeKeyUpDelegate(keyCode, shift, cancel);
+                m_BeforeKeyUpDelegate(keyCode, shift, ref cancel);
                 return;
             }
         }
-        public void BeforeKeyDown(int keyCode, int shift, ByRef cancel) {
+        public void BeforeKeyDown(int keyCode, int shift, ref object cancel) {
             if (m_BeforeKeyDownDelegate != null) {
-                m_BeforeKeyDownDelegate(keyCode, shift, cancel);
+                m_BeforeKeyDownDelegate(keyCode, shift, ref cancel);
                 return;
             }
         }
@@ -136,15 +135,15 @@ namespace OWC10 {
         /// Only this command event carries cancel. CommandExecute receives only the outcome as
         /// succeeded, after the command has already run.
         /// </summary>
-        public void CommandBeforeExecute(object command, ByRef cancel) {
+        public void CommandBeforeExecute(object command, ref object cancel) {
             if (m_CommandBeforeExecuteDelegate != null) {
-                m_CommandBeforeExecuteDelegate(command, cancel);
+                m_CommandBeforeExecuteDelegate(command, ref cancel);
                 return;
             }
         }
-        public void CommandTipText(object command, ByRef caption) {
+        public void CommandTipText(object command, ref object caption) {
             if (m_CommandTipTextDelegate != null) {
-                m_CommandTipTextDelegate(command, caption);
+                m_CommandTipTextDelegate(command, ref caption);
                 return;
             }
         }
@@ -152,15 +151,15 @@ namespace OWC10 {
         /// The Checked and Enabled queries return their answers only through ByRef values. A null
         /// delegate leaves those values exactly as the component passed them in.
         /// </summary>
-        public void CommandChecked(object command, ByRef isChecked) {
+        public void CommandChecked(object command, ref object isChecked) {
             if (m_CommandCheckedDelegate != null) {
-                m_CommandCheckedDelegate(command, isChecked);
+                m_CommandCheckedDelegate(command, ref isChecked);
                 return;
             }
         }
-        public void CommandEnabled(object command, ByRef enabled) {
+        public void CommandEnabled(object command, ref object enabled) {
             if (m_CommandEnabledDelegate != null) {
-                m_CommandEnabledDelegate(command, enabled);
+                m_CommandEnabledDelegate(command, ref enabled);
                 return;
             }
         }

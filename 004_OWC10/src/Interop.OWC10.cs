@@ -4,7 +4,7 @@ namespace OWC10
     using System.Diagnostics.CodeAnalysis;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
-    using MSDATASRC;
+    using msdatasrc;
     using MSComctlLib;
     using ADODB;
 

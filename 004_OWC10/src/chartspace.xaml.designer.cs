@@ -189,7 +189,7 @@ namespace OWC10
                 m_BeforeRenderDelegate(Draw, RenderContext, ref RenderImmediate);
         }
         public void BeforeContextMenu(int x, int y, ref object Menu,
-            ref bool DefaultMenu)
+            ref object DefaultMenu)
         {
             if (m_BeforeContextMenuDelegate != null)
                 // Call the delegate
@@ -201,31 +201,31 @@ namespace OWC10
                 // Call the delegate
                 m_CommandExecuteDelegate(bstrCmd, pVal);
         }
-        public void CommandBeforeExecute(object bstrCmd, ref bool pVal)
+        public void CommandBeforeExecute(object bstrCmd, ref object pVal)
         {
             if (m_CommandBeforeExecuteDelegate != null)
                 // Call the delegate
                 m_CommandBeforeExecuteDelegate(bstrCmd, ref pVal);
         }
-        public void CommandTipText(object bstrCmd, ref string pVal)
+        public void CommandTipText(object bstrCmd, ref object pVal)
         {
             if (m_CommandTipTextDelegate != null)
                 // Call the delegate
                 m_CommandTipTextDelegate(bstrCmd, ref pVal);
         }
-        public void CommandChecked(object bstrCmd, ref bool pVal)
+        public void CommandChecked(object bstrCmd, ref object pVal)
         {
             if (m_CommandCheckedDelegate != null)
                 // Call the delegate
                 m_CommandCheckedDelegate(bstrCmd, ref pVal);
         }
-        public void CommandEnabled(object bstrCmd, ref bool pVal)
+        public void CommandEnabled(object bstrCmd, ref object pVal)
         {
             if (m_CommandEnabledDelegate != null)
                 // Call the delegate
                 m_CommandEnabledDelegate(bstrCmd, ref pVal);
         }
-        public void BeforeScreenTip(ref string sTip, object dwTipType)
+        public void BeforeScreenTip(ref object sTip, object dwTipType)
         {
             if (m_BeforeScreenTipDelegate != null)
                 // Call the delegate
@@ -261,19 +261,19 @@ namespace OWC10
                 // Call the delegate
                 m_MouseDownDelegate(X, Y, Keys, Button);
         }
-        public void BeforeKeyPress(int KeyAscii, ref int KeyOut)
+        public void BeforeKeyPress(int KeyAscii, ref object KeyOut)
         {
             if (m_BeforeKeyPressDelegate != null)
                 // Call the delegate
                 m_BeforeKeyPressDelegate(KeyAscii, ref KeyOut);
         }
-        public void BeforeKeyUp(int KeyCode, int Shift, ref int KeyOut)
+        public void BeforeKeyUp(int KeyCode, int Shift, ref object KeyOut)
         {
             if (m_BeforeKeyUpDelegate != null)
                 // Call the delegate
                 m_BeforeKeyUpDelegate(KeyCode, Shift, ref KeyOut);
         }
-        public void BeforeKeyDown(int KeyCode, int Shift, ref int KeyOut)
+        public void BeforeKeyDown(int KeyCode, int Shift, ref object KeyOut)
         {
             if (m_BeforeKeyDownDelegate != null)
                 // Call the delegate

@@ -127,8 +127,12 @@ Public Class Main
     End Sub
 
     Private Sub btnAddTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddTask.Click
-        Dim OldRow As Integer = DataGrid1.CurrentRowIndex
-        _Refresh(HandleData.GetDataTable("AddTask", DataGrid1.CurrentRowIndex))
+        ' The list's position is -1 while the grid is empty, where Mono's CurrentRowIndex gives 0.
+        Dim OldRow As Integer = BindingContext(dv).Position
+        ' Mono's grid loses its place when the table it shows gains or loses rows, so it lets go
+        ' of the view until _Refresh binds the changed table again.
+        DataGrid1.DataSource = Nothing
+        _Refresh(HandleData.GetDataTable("AddTask", OldRow))
         ' After adding, the selection moves to the row after the one that was current.
         DataGrid1.CurrentRowIndex = OldRow + 1
     End Sub
@@ -136,10 +140,11 @@ Public Class Main
 
     Private Sub btnDeleteTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteTask.Click
         Dim OldRow As Integer = DataGrid1.CurrentRowIndex
+        DataGrid1.DataSource = Nothing
         _Refresh(HandleData.GetDataTable("DeleteTask", OldRow))
         ' Binding a new view puts the grid back on row 0, so the row index saved before the
         ' refresh is restored.
-        DataGrid1.CurrentRowIndex = OldRow
+        BindingContext(dv).Position = OldRow
     End Sub
 
 
@@ -156,15 +161,20 @@ Public Class Main
 
 
     Private Sub mnuAddTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddTask.Click
-        Dim OldRow As Integer = DataGrid1.CurrentRowIndex
-        _Refresh(HandleData.GetDataTable("AddTask", DataGrid1.CurrentRowIndex))
+        ' The list's position is -1 while the grid is empty, where Mono's CurrentRowIndex gives 0.
+        Dim OldRow As Integer = BindingContext(dv).Position
+        ' Mono's grid loses its place when the table it shows gains or loses rows, so it lets go
+        ' of the view until _Refresh binds the changed table again.
+        DataGrid1.DataSource = Nothing
+        _Refresh(HandleData.GetDataTable("AddTask", OldRow))
         DataGrid1.CurrentCell = New DataGridCell((OldRow), 1)
     End Sub
 
     Private Sub mnuDeleteTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteTask.Click
         Dim OldRow As Integer = DataGrid1.CurrentRowIndex
+        DataGrid1.DataSource = Nothing
         _Refresh(HandleData.GetDataTable("DeleteTask", OldRow))
-        DataGrid1.CurrentRowIndex = OldRow
+        BindingContext(dv).Position = OldRow
     End Sub
 
     Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click

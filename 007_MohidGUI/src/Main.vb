@@ -1782,11 +1782,11 @@ Public Class Main
                 MohidFiles = IO.Directory.GetFiles(dir, "*.s*")
 
                 For Each FileName In MohidFiles
-                    ListView1.Items.Add(ExtractNameFromFullPath(FileName))
+                    ListView1.Items.Add(GetNameFromPathAndName(FileName))
                     ListView1.Items(I).ImageIndex = 14
                     ' The stored path is relative to ProjectDir, which ListView1_DoubleClick
                     ' prefixes again.
-                    ListView1.Items(I).SubItems.Add(AuxSim.SimDir & "\res\Run" & Format(AuxRun.RunID, "G") & "\" & ExtractNameFromFullPath(FileName))
+                    ListView1.Items(I).SubItems.Add(AuxSim.SimDir & "\res\Run" & Format(AuxRun.RunID, "G") & "\" & GetNameFromPathAndName(FileName))
                     ListView1.Items(I).SubItems.Add(System.IO.File.GetLastWriteTime(FileName))
                     I = I + 1
                 Next

@@ -1,4 +1,4 @@
-Module modPath
+Public Module modPath
     Public Function GetNameFromPathAndName(ByVal sThePathAndName$) As String
         ' ---------------------------------------------------------------------------
         ' FUNCTION   GetNameFromPathAndName  (String) (PUBLIC)
@@ -25,10 +25,11 @@ Module modPath
         
         Dim sTemp$, i&
         sTemp = Trim$(sThePathAndName)
-        ' With no backslash the result is Nothing; otherwise it ends at the last backslash.
-        If InStr(sTemp, "\") = 0 Then Exit Function
+        ' With no separator the result is Nothing; otherwise it ends at the last separator, a
+        ' backslash or, for the paths of this platform, a slash.
+        If InStr(sTemp, "\") = 0 And InStr(sTemp, "/") = 0 Then Exit Function
         For i = Len(sTemp) To 1 Step -1
-            If Mid(sTemp, i, 1) = "\" Then
+            If Mid(sTemp, i, 1) = "\" Or Mid(sTemp, i, 1) = "/" Then
                 GetPathFromPathAndName = Mid(sTemp, 1, i)
                 Exit For
             End If

@@ -1,4 +1,4 @@
-Module modAddBackslash
+Public Module modAddBackslash
     
     Public Function AddBackslash(ByVal sThePath$) As String
         ' ---------------------------------------------------------------------------
