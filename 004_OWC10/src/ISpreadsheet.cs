@@ -151,5 +151,216 @@ namespace OWC10
 		[global::System.Runtime.CompilerServices.SpecialName]
 		[return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Interface)]
 		global::OWC10.Range get_Range([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct), global::System.Runtime.InteropServices.In] object Cell1, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.Struct), global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.Optional] object Cell2);
+
+		/// <summary>
+		/// The properties that AxSpreadsheet forwards, each with the DispId that the wrapper declares
+		/// for it.
+		/// </summary>
+		[global::System.Runtime.InteropServices.DispId(1101)]
+		global::OWC10.Range ActiveCell { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1102)]
+		global::OWC10.Worksheet ActiveSheet { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1103)]
+		global::OWC10.Window ActiveWindow { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1104)]
+		global::OWC10.Workbook ActiveWorkbook { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1008)]
+		bool AllowPropertyToolbox { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1105)]
+		global::OWC10.Spreadsheet Application { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1009)]
+		bool AutoFit { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1106)]
+		int Build { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1107)]
+		string BuildNumber { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1025)]
+		global::OWC10.XlCalculation Calculation { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1108)]
+		int CalculationVersion { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1109)]
+		bool CanUndo { get; }
+
+		[global::System.Runtime.InteropServices.DispId(0)]
+		string Caption { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1110)]
+		global::OWC10.Range Cells { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1111)]
+		global::OWC10.Range Columns { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1112)]
+		global::OWC10.OCCommands Commands { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1113)]
+		object Constants { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1002)]
+		string CSVData { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1003)]
+		string CSVURL { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1114)]
+		string DataMember { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1115)]
+		global::msdatasrc.DataSource DataSource { set; }
+
+		[global::System.Runtime.InteropServices.DispId(1001)]
+		string DataType { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1116)]
+		bool DesignMode { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1117)]
+		bool Dirty { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1118)]
+		bool DisplayBranding { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1013)]
+		bool DisplayColumnHeadings { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1119)]
+		bool DisplayDesignTimeUI { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1015)]
+		bool DisplayGridlines { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1017)]
+		bool DisplayHorizontalScrollBar { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1018)]
+		bool DisplayOfficeLogo { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(4002)]
+		bool DisplayPropertyToolbox { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1019)]
+		bool DisplayRowHeadings { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1022)]
+		bool DisplayTitleBar { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1023)]
+		bool DisplayToolbar { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1021)]
+		bool DisplayVerticalScrollBar { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1024)]
+		bool DisplayWorkbookTabs { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1026)]
+		bool EnableEvents { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1029)]
+		bool EnableUndo { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1004)]
+		string HTMLData { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1005)]
+		string HTMLURL { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1033)]
+		uint InstanceID { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1121)]
+		global::OWC10.OWCLanguageSettings LanguageSettings { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1036)]
+		object MaxHeight { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1038)]
+		object MaxWidth { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1122)]
+		int MajorVersion { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1123)]
+		string MinorVersion { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1039)]
+		bool MoveAfterReturn { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1040)]
+		global::OWC10.XlDirection MoveAfterReturnDirection { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1124)]
+		string Name { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1125)]
+		global::OWC10.Names Names { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1127)]
+		string RevisionNumber { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1042)]
+		bool RightToLeft { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1128)]
+		global::OWC10.Range Rows { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1044)]
+		bool ScreenUpdating { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1045)]
+		global::OWC10.Range Selection { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1129)]
+		global::OWC10.Sheets Sheets { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1130)]
+		global::OWC10.TitleBar TitleBar { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1131)]
+		global::MSComctlLib.Toolbar Toolbar { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1132)]
+		string Value { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1133)]
+		string Version { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1048)]
+		string ViewableRange { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1134)]
+		bool ViewOnlyMode { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1135)]
+		global::OWC10.Windows Windows { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1136)]
+		global::OWC10.Workbooks Workbooks { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1137)]
+		global::OWC10.Worksheets Worksheets { get; }
+
+		[global::System.Runtime.InteropServices.DispId(1006)]
+		string XMLData { get; set; }
+
+		[global::System.Runtime.InteropServices.DispId(1007)]
+		string XMLURL { get; set; }
+
+		/// <summary>
+		/// A property-get with an index, as get_Range is. The wrapper declares no DispId for it.
+		/// </summary>
+		[global::System.Runtime.CompilerServices.SpecialName]
+		object get_International(object Index);
 	}
 }

@@ -455,5 +455,183 @@ namespace OWC10
         [System.Runtime.InteropServices.DispIdAttribute(1610743916)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         void OkToBindToControlByName();
+        
+        /// <summary>
+        /// The properties that AxPivotTable forwards, each with the DispId that the wrapper declares
+        /// for it.
+        /// </summary>
+        [System.Runtime.InteropServices.DispIdAttribute(1610743808)]
+        OWC10.PivotView ActiveView { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6031)]
+        object Selection { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6000)]
+        string DataMember { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6048)]
+        OWC10.PivotData ActiveData { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743814)]
+        string Version { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743815)]
+        bool HasDetails { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6008)]
+        bool DisplayToolbar { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6009)]
+        bool AllowGrouping { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6010)]
+        bool AllowFiltering { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6011)]
+        bool AllowDetails { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6012)]
+        bool AllowPropertyToolbox { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6027)]
+        bool AllowCustomOrdering { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6013)]
+        bool AutoFit { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6037)]
+        msdatasrc.DataSource DataSource { set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6014)]
+        object BackColor { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6015)]
+        bool DisplayExpandIndicator { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6016)]
+        bool RightToLeft { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6017)]
+        int MaxWidth { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6018)]
+        int MaxHeight { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743844)]
+        int Width { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743846)]
+        int Height { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6002)]
+        string XMLData { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(4002)]
+        bool DisplayPropertyToolbox { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(4001)]
+        bool DisplayFieldList { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743855)]
+        object Constants { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743856)]
+        int MajorVersion { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743857)]
+        string MinorVersion { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743858)]
+        string BuildNumber { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743869)]
+        ADODB.Connection Connection { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6038)]
+        string ConnectionString { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6036)]
+        string CommandText { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743864)]
+        OWC10.ProviderType ProviderType { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743865)]
+        object Parent { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743866)]
+        OWC10.PivotTableMemberExpandEnum MemberExpand { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743872)]
+        string RevisionNumber { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6025)]
+        bool DisplayAlerts { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743875)]
+        object DataMemberStrings { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743876)]
+        OWC10.PivotClassFactory ClassFactory { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743878)]
+        int Left { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743879)]
+        int Top { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743880)]
+        int Hwnd { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743883)]
+        object ActiveObject { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743885)]
+        OWC10.OCCommands Commands { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743888)]
+        bool UserMode { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6040)]
+        string DataMemberCaption { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743892)]
+        object DataSourceEx { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6047)]
+        bool IsDirty { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6041)]
+        string CubeProvider { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743901)]
+        string SelectionType { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6042)]
+        bool DisplayScreenTips { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743904)]
+        bool ViewOnlyMode { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(6050)]
+        bool DisplayDesignTimeUI { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743907)]
+        MSComctlLib.Toolbar Toolbar { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743908)]
+        OWC10.PivotEditModeEnum EditMode { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743909)]
+        string HTMLData { get; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743910)]
+        string DataSourceName { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743912)]
+        bool DisplayBranding { get; set; }
+        
+        [System.Runtime.InteropServices.DispIdAttribute(1610743914)]
+        bool DisplayOfficeLogo { get; set; }
     }
 }

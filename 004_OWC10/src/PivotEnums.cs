@@ -34,4 +34,8 @@ namespace OWC10
     public enum PivotShowAsEnum
     {
     }
+
+    public enum ProviderType
+    {
+    }
 }

@@ -1,8 +1,8 @@
 namespace OWC10
 {
     /// <summary>
-    /// Pivot view and result interfaces that the others return or derive from. No member of them
-    /// is called and their Guids are not known here, so they are plain interfaces.
+    /// Pivot interfaces that the others return or derive from. No member of them is called and
+    /// their Guids are not known here, so they are plain interfaces.
     /// </summary>
     public interface PivotAxis
     {
@@ -41,6 +41,10 @@ namespace OWC10
     }
 
     public interface PivotData
+    {
+    }
+
+    public interface PivotClassFactory
     {
     }
 }

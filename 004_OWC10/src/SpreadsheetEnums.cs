@@ -54,6 +54,10 @@ namespace OWC10
     {
     }
 
+    public enum XlCalculation
+    {
+    }
+
     public enum XlLineStyle
     {
     }
