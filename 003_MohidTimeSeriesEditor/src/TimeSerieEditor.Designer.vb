@@ -156,7 +156,7 @@ Partial Class TimeSerieEditor
         '
         'txtInitialDate
         '
-        Me.txtInitialDate.CustomFormat = "yyyy-MMM-dd hh:mm:ss"
+        Me.txtInitialDate.CustomFormat = "yyyy-MMM-dd HH:mm:ss"
         Me.txtInitialDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtInitialDate.Location = New System.Drawing.Point(224, 24)
         Me.txtInitialDate.Name = "txtInitialDate"
