@@ -68,7 +68,6 @@ Partial Class Geometry
         '
         'ButtonOK
         '
-        Me.ButtonOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButtonOK.Location = New System.Drawing.Point(104, 336)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.TabIndex = 10

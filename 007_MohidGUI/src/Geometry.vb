@@ -306,8 +306,13 @@ Public Class Geometry
 
 #End Region
 
+    ''' <summary>
+    ''' The dialog result is set only once the file is written: closing empties Domains, and Mono
+    ''' raises the closing events as soon as a modal form's result is set.
+    ''' </summary>
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         WriteDataFile()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
 #Region "Events"

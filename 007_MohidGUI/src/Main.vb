@@ -84,10 +84,10 @@ Public Class Main
                 CommandLine = CommandLine.Remove(Len(CommandLine) - 1, 1)
             End If
             lProject.ProjectFile = CommandLine
-            ' ProjectDir keeps the trailing backslash, because relative paths are appended to it
-            ' directly everywhere. For example, "C:\P\a.moh" gives "C:\P\". A path without a
-            ' backslash gives an empty ProjectDir.
-            lProject.ProjectDir = CommandLine.Substring(0, CommandLine.LastIndexOf("\") + 1)
+            ' ProjectDir keeps the trailing separator (a backslash, or a slash on this platform),
+            ' because relative paths are appended to it directly everywhere. For example,
+            ' "C:\P\a.moh" gives "C:\P\". A path without a separator gives an empty ProjectDir.
+            lProject.ProjectDir = CommandLine.Substring(0, CommandLine.LastIndexOfAny("\/".ToCharArray()) + 1)
             OpenProject()
         End If
 
@@ -429,7 +429,7 @@ Public Class Main
         Next
 
         '  Removes from treeview simulation node
-        If Currnode.TreeType = myTreeNode.TypeSimulation Then TreeView1.Nodes.Remove(Currnode)
+        If Currnode.TreeType = myTreeNode.TypeSimulation Then Currnode.Remove()
 
     End Sub
 
@@ -511,7 +511,7 @@ Public Class Main
 
         Next
 
-        If CurrNode.TreeType = myTreeNode.TypeData Then TreeView1.Nodes.Remove(CurrNode)
+        If CurrNode.TreeType = myTreeNode.TypeData Then CurrNode.Remove()
 
     End Sub
 
@@ -733,7 +733,7 @@ Public Class Main
                 Exit Sub
             Else
                 lProject.ProjectFile = OpenFileDialog1.FileName
-                lProject.ProjectDir = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOf("\") + 1)
+                lProject.ProjectDir = OpenFileDialog1.FileName.Substring(0, OpenFileDialog1.FileName.LastIndexOfAny("\/".ToCharArray()) + 1)
                 OpenProject()
                 mnuPreProc_Click(sender, e)
             End If
@@ -882,6 +882,7 @@ Public Class Main
                         'Get Run Values
                         DataF.GetDataStr("RUN_NAME", NewRun.txtRunName.Text, 3)
                         DataF.GetDataStr("FATHER_RUN_ID", FatherRunID, 3)
+                        NewRun.PrevID = FatherRunID
 
                         For Each NewModule In NewRun.Modules
                             NewModule.InUse = True
@@ -1471,7 +1472,7 @@ Public Class Main
 
     Private Sub mnuRecent1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRecent1.Click
         lProject.ProjectFile = mnuRecent1.Text
-        lProject.ProjectDir = mnuRecent1.Text.Substring(0, mnuRecent1.Text.LastIndexOf("\") + 1)
+        lProject.ProjectDir = mnuRecent1.Text.Substring(0, mnuRecent1.Text.LastIndexOfAny("\/".ToCharArray()) + 1)
         OpenProject()
         mnuPreProc_Click(sender, e)
     End Sub
@@ -1479,7 +1480,7 @@ Public Class Main
     Private Sub mnuRecent2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRecent2.Click
         Dim Temp As String
         lProject.ProjectFile = mnuRecent2.Text
-        lProject.ProjectDir = mnuRecent2.Text.Substring(0, mnuRecent2.Text.LastIndexOf("\") + 1)
+        lProject.ProjectDir = mnuRecent2.Text.Substring(0, mnuRecent2.Text.LastIndexOfAny("\/".ToCharArray()) + 1)
         ' The opened file is swapped with slot 1. OpenProject finds it already listed, so it does
         ' not shift the list. For example, clicking C in [A,B,C,D] gives [C,B,A,D].
         OpenProject()
@@ -1494,7 +1495,7 @@ Public Class Main
     Private Sub mnuRecent3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRecent3.Click
         Dim Temp As String
         lProject.ProjectFile = mnuRecent3.Text
-        lProject.ProjectDir = mnuRecent3.Text.Substring(0, mnuRecent3.Text.LastIndexOf("\") + 1)
+        lProject.ProjectDir = mnuRecent3.Text.Substring(0, mnuRecent3.Text.LastIndexOfAny("\/".ToCharArray()) + 1)
         OpenProject()
         mnuPreProc_Click(sender, e)
 
@@ -1508,7 +1509,7 @@ Public Class Main
     Private Sub mnuRecent4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRecent4.Click
         Dim Temp As String
         lProject.ProjectFile = mnuRecent4.Text
-        lProject.ProjectDir = mnuRecent4.Text.Substring(0, mnuRecent4.Text.LastIndexOf("\") + 1)
+        lProject.ProjectDir = mnuRecent4.Text.Substring(0, mnuRecent4.Text.LastIndexOfAny("\/".ToCharArray()) + 1)
         OpenProject()
         mnuPreProc_Click(sender, e)
 

@@ -58,6 +58,7 @@ Partial Class RemoveItems
         '
         'ButtonOK
         '
+        Me.ButtonOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButtonOK.Location = New System.Drawing.Point(40, 144)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.TabIndex = 3

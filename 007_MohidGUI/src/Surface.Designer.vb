@@ -65,7 +65,6 @@ Partial Class Surface
         '
         'ButtonOK
         '
-        Me.ButtonOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButtonOK.Location = New System.Drawing.Point(88, 256)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.TabIndex = 4

@@ -461,11 +461,12 @@ Public Class Surface
     End Sub
 
     ''' <summary>
-    ''' ButtonOK's DialogResult closes the form after this handler, so the file is written while the
-    ''' collection is still full.
+    ''' The dialog result is set only once the file is written, while the collection is still full:
+    ''' closing empties it, and Mono raises the closing events as soon as a modal form's result is set.
     ''' </summary>
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         Call WriteDataFile()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Finalize()
     End Sub
 

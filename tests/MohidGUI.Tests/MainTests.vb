@@ -1,0 +1,258 @@
+Imports System.IO
+Imports Xunit
+Imports Mohid_Base
+Imports Mohid_GUI
+
+' Main keeps the project in shared fields, so these tests run one after another, each on a new
+' window and project folder.
+Public Class MainTests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly Answers As New Dialogs
+    Private ReadOnly Window As Main
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        ' The test host's own arguments reach ReadCommandLine as a project file that does not exist.
+        Answers.Answer(Dialogs.Reply(DialogResult.OK))
+        Window = New Main
+        Window.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answers.Answer(Dialogs.Reply(DialogResult.No))
+        Window.mnuClose.PerformClick()
+        Window.Dispose()
+        Answers.Dispose()
+        Directory.Delete(Folder, True)
+    End Sub
+
+    Private Function NewProject() As TreeNode
+        Answers.Answer(Sub(F)
+                           Dim Dialog As Project = CType(F, Project)
+                           Dialog.TextBox1.Text = "Demo"
+                           Dialog.TextBox3.Text = Folder
+                           Dialog.ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuNew.PerformClick()
+        Return Window.TreeView1.Nodes(0)
+    End Function
+
+    Private Function InsertSimulation(ByVal Parent As TreeNode, Optional ByVal Bathymetry As String = "") As TreeNode
+        Window.TreeView1.SelectedNode = Parent
+        Answers.Answer(Sub(F)
+                           CType(F, Simulation).txtBathymetry.Text = Bathymetry
+                           CType(F, Simulation).ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuInsertSimulation.PerformClick()
+        Return Parent.Nodes(0)
+    End Function
+
+    Private Function InsertRun(ByVal Parent As TreeNode, Optional ByVal DT As String = Nothing) As TreeNode
+        Window.TreeView1.SelectedNode = Parent
+        Answers.Answer(Sub(F)
+                           If DT IsNot Nothing Then CType(F, Run).txtDT.Text = DT
+                           CType(F, Run).ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuInsertRun.PerformClick()
+        Return Parent.Nodes(Parent.Nodes.Count - 1)
+    End Function
+
+    Private Function DataFile(ByVal Name As String) As String
+        Return Path.Combine(Folder, "Simulation_1", "data", Name)
+    End Function
+
+    Private Function GetRun(ByVal Index As Integer) As Run
+        Return CType(CType(Main.Simulations(1), Simulation).Runs(Index), Run)
+    End Function
+
+    ' Module 1 is Model, 3 Geometry, 4 InterfaceWaterAir (Run.RegisterModules).
+    Private Function GetModule(ByVal RunIndex As Integer, ByVal Index As Integer) As MohidModule
+        Return CType(GetRun(RunIndex).Modules(Index), MohidModule)
+    End Function
+
+    ' As a double-click on the module's row of the run's list.
+    Private Sub OpenModule(ByVal Name As String)
+        For Each Item As ListViewItem In Window.ListView1.Items
+            Item.Selected = (Item.Text = Name)
+        Next
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window.ListView1, New Object() {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub ProjectSimulationsAndRunsAreInsertedAndDeleted()
+        Dim Root As TreeNode = NewProject()
+        Assert.Equal("Demo", Root.Text)
+        For Each Name As String In {"Figures", "GeneralData", "Temp"}
+            Assert.True(Directory.Exists(Path.Combine(Folder, Name)), Name)
+        Next
+
+        Dim SimNode As TreeNode = InsertSimulation(Root)
+        Dim SimDir As String = Path.Combine(Folder, "Simulation_1")
+        For Each Name As String In {"data", "exe", "res", "figures"}
+            Assert.True(Directory.Exists(Path.Combine(SimDir, Name)), Name)
+        Next
+
+        Dim RunNode As TreeNode = InsertRun(SimNode, "30")
+        File.WriteAllText(DataFile("Geometry_1.dat"), "MINIMUMDEPTH : 0.5" & vbLf)
+
+        ' A run under a run starts where its father ends, with its DT and copies of its data files.
+        Dim ChildNode As TreeNode = InsertRun(RunNode)
+        Dim FatherEnd, ChildStart As Date, ChildDT As String = Nothing
+        Call New EnterData(DataFile("Model_1.dat")).GetDataTime("END", FatherEnd)
+        Dim ChildModel As New EnterData(DataFile("Model_2.dat"))
+        ChildModel.GetDataTime("START", ChildStart)
+        ChildModel.GetDataStr("DT", ChildDT)
+        Assert.Equal(FatherEnd, ChildStart)
+        Assert.Equal("30", ChildDT)
+        Assert.Equal("MINIMUMDEPTH : 0.5" & vbLf, File.ReadAllText(DataFile("Geometry_2.dat")))
+
+        Window.TreeView1.SelectedNode = ChildNode
+        Answers.Answer(Sub(F) CType(F, RemoveItems).ButtonOK.PerformClick())
+        Window.mnuDelete.PerformClick()
+        Assert.Equal(0, RunNode.Nodes.Count)
+        Assert.Equal(1, CType(Main.Simulations(1), Simulation).Runs.Count)
+        Assert.False(File.Exists(DataFile("Geometry_2.dat")))
+        Assert.True(File.Exists(DataFile("Geometry_1.dat")))
+
+        Window.TreeView1.SelectedNode = SimNode
+        Answers.Answer(Sub(F) CType(F, RemoveItems).ButtonOK.PerformClick())
+        Window.mnuDelete.PerformClick()
+        Assert.Equal(0, Root.Nodes.Count)
+        Assert.Equal(0, Main.Simulations.Count)
+        Assert.False(Directory.Exists(SimDir))
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub ProjectFileRoundTrips()
+        Dim SimNode As TreeNode = InsertSimulation(NewProject(), "bathymetry.dat")
+        Dim ChildNode As TreeNode = InsertRun(InsertRun(SimNode))
+        Dim Sim As Simulation = CType(Main.Simulations(1), Simulation)
+        Sim.DlgTimeSeriesToCreate.ListView1.Items.Add("series.dat")
+        Sim.DlgTidalChartsToCreate.ListView1.Items.Add("tides.dat")
+        With Sim.DlgImagesToCreate.ListView1.Items.Add("map.ims")
+            .SubItems.Add("map.dsd")
+            .SubItems.Add("maps")
+            .Checked = False
+        End With
+        GetModule(2, 3).InUse = False
+        ' The description pane's text goes to the node selected while it is typed.
+        Window.TreeView1.SelectedNode = ChildNode
+        Window.RichTextBox1.Text = "first line" & vbLf & "second line"
+        Window.TreeView1.SelectedNode = SimNode
+
+        Window.mnuSave.PerformClick()
+        Window.mnuClose.PerformClick()
+        Assert.Equal(0, Window.TreeView1.Nodes.Count)
+        Window.mnuRecent1.PerformClick()
+
+        Assert.Equal("Demo", Window.TreeView1.Nodes(0).Text)
+        Assert.Equal("Run_2", Window.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0).Text)
+        Sim = CType(Main.Simulations(1), Simulation)
+        Assert.Equal("bathymetry.dat", Sim.txtBathymetry.Text)
+        Assert.Equal("series.dat", Sim.DlgTimeSeriesToCreate.ListView1.Items(0).Text)
+        Assert.Equal("tides.dat", Sim.DlgTidalChartsToCreate.ListView1.Items(0).Text)
+        Dim Image As ListViewItem = Sim.DlgImagesToCreate.ListView1.Items(0)
+        Assert.Equal({"map.ims", "map.dsd", "maps"}, {Image.Text, Image.SubItems(1).Text, Image.SubItems(2).Text})
+        Assert.False(Image.Checked)
+        Assert.Equal(1, GetRun(2).PrevID)
+        Assert.Equal("first line" & vbLf & "second line", GetRun(2).Description)
+        Assert.False(GetModule(2, 3).InUse)
+        Assert.True(GetModule(2, 1).InUse)
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub VersionOneProjectIsImported()
+        Dim OldFile As String = Path.Combine(Folder, "Old.moh")
+        File.WriteAllLines(OldFile, {"PROJECT_VERSION : 1", "PROJECT_NAME : Old",
+            "<BeginSimulation>", "SIMULATION_NAME : Sim", "SIMULATION_ID : 1",
+            "<BeginRun>", "RUN_ID : 1", "RUN_NAME : First", "FATHER_RUN_ID : 0", "DATA_MODEL : Sim\data\first.dat", "<EndRun>",
+            "<BeginRun>", "RUN_ID : 2", "RUN_NAME : Second", "FATHER_RUN_ID : 1", "<EndRun>",
+            "<EndSimulation>"})
+        Window.mnuRecent1.Text = OldFile
+        ' It then asks for a file to save the new format in; cancelled, the imported tree stays.
+        Answers.Answer(Dialogs.Reply(DialogResult.OK), Dialogs.Reply(DialogResult.Cancel))
+        Window.mnuRecent1.PerformClick()
+
+        Assert.Equal(Folder & "/", Main.lProject.ProjectDir)
+        Assert.Equal("Second", Window.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0).Text)
+        Assert.Equal(1, GetRun(2).PrevID)
+        Assert.Equal("Sim\data\first.dat", GetModule(1, 1).DataFile)
+        Assert.True(GetModule(2, 3).InUse)
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub ModuleDataIsCopiedToAnotherRun()
+        Dim SimNode As TreeNode = InsertSimulation(NewProject())
+        Dim First As TreeNode = InsertRun(SimNode)
+        Dim Second As TreeNode = InsertRun(SimNode)
+        File.WriteAllText(DataFile("Geometry_1.dat"), "MINIMUMDEPTH : 0.5" & vbLf)
+        GetModule(1, 4).InUse = False
+
+        Window.TreeView1.SelectedNode = First
+        Window.ListView1.Items(2).Selected = True
+        Window.mnuCopy.PerformClick()
+        Window.TreeView1.SelectedNode = Second
+        Answers.Answer(Dialogs.Reply(DialogResult.Yes))
+        Window.mnuPaste.PerformClick()
+
+        Assert.Equal("MINIMUMDEPTH : 0.5" & vbLf, File.ReadAllText(DataFile("Geometry_2.dat")))
+        Assert.False(GetModule(2, 4).InUse)
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub ModuleDialogWritesAndReadsItsDataFile()
+        Window.TreeView1.SelectedNode = InsertRun(InsertSimulation(NewProject()))
+        Answers.Answer(Sub(F)
+                           Dim Dialog As Geometry = CType(F, Geometry)
+                           Dialog.txtMinimumDepth.Text = "0.5"
+                           Dialog.ButtonAdd.PerformClick()
+                           Dialog.ButtonOK.PerformClick()
+                       End Sub,
+                       Sub(F)
+                           CType(F, GeometryDomain).txtLayers.Text = "3"
+                           CType(F, GeometryDomain).ButtonOK.PerformClick()
+                       End Sub)
+        OpenModule("Geometry")
+        Dim Lines() As String = File.ReadAllLines(DataFile("Geometry_1.dat"))
+        Assert.Contains("MINIMUMDEPTH : 0.5", Lines)
+        Assert.Contains("<begindomain>", Lines)
+        Assert.Contains("LAYERS : 3", Lines)
+
+        Dim Domains As Integer, Depth As String = Nothing
+        Answers.Answer(Sub(F)
+                           Dim Dialog As Geometry = CType(F, Geometry)
+                           Domains = Dialog.ListDomains.Items.Count
+                           Depth = Dialog.txtMinimumDepth.Text
+                           Dialog.ButtonCancel.PerformClick()
+                       End Sub)
+        OpenModule("Geometry")
+        Assert.Equal(1, Domains)
+        Assert.Equal("0.5", Depth)
+
+        ' With the text editor chosen in the options, the editor gets the data file instead.
+        Dim Editor As String = Path.Combine(Folder, "editor.sh"), Opened As String = Path.Combine(Folder, "opened.txt")
+        File.WriteAllText(Editor, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & Opened & """" & vbLf)
+        Process.Start("chmod", "+x " & Editor).WaitForExit()
+        Main.lOptions.TextEditor = Editor
+        ProjectOptions.OpenMethod = ProjectOptions.OpenMethods.TextEditor
+        Try
+            OpenModule("Geometry")
+            Dim Waited As Integer = 0
+            Do Until File.Exists(Opened) OrElse Waited > 100
+                Threading.Thread.Sleep(100)
+                Waited += 1
+            Loop
+            Assert.Equal(DataFile("Geometry_1.dat"), Path.GetFullPath(File.ReadAllText(Opened).Trim().Replace("\", "/")))
+        Finally
+            ProjectOptions.OpenMethod = ProjectOptions.OpenMethods.ShowDialog
+        End Try
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+End Class
