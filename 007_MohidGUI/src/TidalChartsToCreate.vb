@@ -1,32 +1,19 @@
 ''' <summary>
 ''' The list of tidal chart settings files that Launch hands, one by one, to its tool for each run of the
-''' simulation. The files are kept in the project file.
+''' simulation. The files are kept in the project file. It is the time series list with its own captions.
 ''' </summary>
 Public Class TidalChartsToCreate
+    Inherits TimeSeriesToCreate
 
     Public Sub New()
         MyBase.New()
 
-        'This call is required by the Windows Form Designer.
-        InitializeComponent()
+        Me.ColFile.Text = "Tidal chart settings File"
+        Me.OpenFile.Filter = "Tidal chart settings|*.dat|All Files|*.*"
+        Me.OpenFile.Title = "Select Tidal Chart Settings..."
+        Me.Name = "TidalChartsToCreate"
+        Me.Text = "Tidal Charts To Create"
 
-    End Sub
-
-    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        If OpenFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Me.ListView1.Items.Add(OpenFile.FileName)
-        End If
-    End Sub
-
-    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
-        Dim objItem As ListViewItem
-        For Each objItem In Me.ListView1.SelectedItems
-            objItem.Remove()
-        Next
-    End Sub
-
-    Private Sub btnClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearAll.Click
-        Me.ListView1.Items.Clear()
     End Sub
 
 End Class
