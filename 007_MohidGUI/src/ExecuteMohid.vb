@@ -280,7 +280,7 @@ Public Class ExecuteMohid
                                         OutputName = RootDir & sim.SimDir & "\" & "figures\Run" & Format(RunID, "G")
                                         'used to strip '.dt2' from the item text
                                         StrippedName = CStr(Item.Text.Remove(Item.Text.LastIndexOf("."), 4))
-                                        ImageName = StrippedName.Substring(StrippedName.LastIndexOf("\") + 1)
+                                        ImageName = StrippedName.Substring(StrippedName.LastIndexOfAny("\/".ToCharArray()) + 1)
 
                                         If Me.chkCreateImages.Checked Then
                                             flag = True

@@ -44,7 +44,8 @@ Public Class Main
 
 #Region "Support for Single Document Interface (SDI)"
     '<SDI App Specific>  Declarations used for bringing main window to front 
-    Public Declare Unicode Function FindWindow Lib "user32" Alias "FindWindowW" (ByVal lpClassName As String, ByVal lpWindowName As String) As Int32
+    ' LPWStr passes Nothing as a null pointer; Mono's marshalling of a Declare's plain String throws on Nothing.
+    Public Declare Unicode Function FindWindow Lib "user32" Alias "FindWindowW" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal lpClassName As String, ByVal lpWindowName As String) As Int32
     Public Declare Unicode Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Int32, ByVal wMsg As Int32, ByVal wParam As Int32, ByVal lParam As Int32) As Int32
     Public Declare Unicode Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hwnd As Int32, ByVal nCmdShow As Int16) As Boolean
 #End Region

@@ -72,6 +72,21 @@ Public Class MainTests
         Return CType(GetRun(RunIndex).Modules(Index), MohidModule)
     End Function
 
+    ' The host-program stand-in (stubs/hostprogram), recording each start in this test's folder.
+    Private Function Recorder() As String
+        Environment.SetEnvironmentVariable("HOSTPROGRAM_LOG", Path.Combine(Folder, "started.log"))
+        Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/hostprogram/hostprogram"))
+    End Function
+
+    Private Function Started(ByVal Count As Integer) As String()
+        Dim Log As String = Path.Combine(Folder, "started.log"), Waited As Integer = 0
+        Do Until (File.Exists(Log) AndAlso File.ReadAllLines(Log).Length >= Count) OrElse Waited > 100
+            Threading.Thread.Sleep(100)
+            Waited += 1
+        Loop
+        Return File.ReadAllLines(Log)
+    End Function
+
     ' As a double-click on the module's row of the run's list.
     Private Sub OpenModule(ByVal Name As String)
         For Each Item As ListViewItem In Window.ListView1.Items
@@ -252,6 +267,86 @@ Public Class MainTests
         Finally
             ProjectOptions.OpenMethod = ProjectOptions.OpenMethods.ShowDialog
         End Try
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub LaunchWritesTreeNomfichsAndBatchFile()
+        Dim SimNode As TreeNode = InsertSimulation(NewProject(), "bathymetry.dat")
+        InsertRun(InsertRun(SimNode))
+        Dim Sim As Simulation = CType(Main.Simulations(1), Simulation)
+        Sim.DlgTidalChartsToCreate.ListView1.Items.Add("tides.dat")
+        Dim Ims As String = Path.Combine(Folder, "map.ims"), Dsd As String = Path.Combine(Folder, "map.dsd")
+        File.WriteAllLines(Dsd, {"FILE : Hydrodynamic_1.hdf5"})
+        With Sim.DlgImagesToCreate.ListView1.Items.Add(Ims)
+            .SubItems.Add(Dsd)
+            .SubItems.Add(Folder)
+            .Checked = True
+        End With
+        Main.lOptions.MohidWater = "water.exe"
+        Main.lOptions.MohidTidalChartTool = "tides.exe"
+        Main.lOptions.MohidPost = "post.exe"
+        Answers.Answer(Sub(F)
+                           Dim Dialog As ExecuteMohid = CType(F, ExecuteMohid)
+                           ' Ticking a run ticks its simulation too.
+                           Dialog.TreeView1.Nodes(0).Nodes(0).Checked = True
+                           Dialog.TreeView1.Nodes(0).Nodes(0).Nodes(0).Checked = True
+                           Dialog.chkRunMohid.Checked = True
+                           Dialog.chkCreateTidal.Checked = True
+                           Dialog.chkCreateImages.Checked = True
+                           Dialog.CheckLaunch.Checked = False
+                           Dialog.ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuLaunch.PerformClick()
+
+        Dim Root As String = Main.lProject.ProjectDir, SimDir As String = Root & "Simulation_1\"
+        Assert.Equal({"Automatic Generated Tree File", "by MOHID GUI", "+" & SimDir & "exe"}, File.ReadAllLines(SimDir & "exe\Tree.dat"))
+        ' The second run continues the first: the model starts from its father's final results.
+        Dim Nomfich() As String = File.ReadAllLines(DataFile("Nomfich_2.dat"))
+        Assert.Contains("IN_BATIM : bathymetry.dat", Nomfich)
+        Assert.Contains("ROOT_SRT : " & SimDir & "res\Run2\", Nomfich)
+        Assert.Contains("IN_MODEL : " & SimDir & "data\Model_2.dat", Nomfich)
+        Assert.Contains("IN_CNDI : " & SimDir & "res\Hydrodynamic_1.fin", Nomfich)
+        Assert.True(Directory.Exists(SimDir & "res\Run2") And Directory.Exists(SimDir & "figures\Run2"))
+        ' Each run: its Nomfich copied for the model, the model, the tidal charts of its results and
+        ' its images from a copy of the DSD pointed at its results; then the mark that 005 waits for.
+        Dim Expected As New List(Of String)
+        For Run As Integer = 1 To 2
+            Expected.AddRange({"copy " & SimDir & "data\Nomfich_" & Run & ".dat " & SimDir & "exe\Nomfich.dat",
+                               "cd """ & SimDir & "exe""", Root.Substring(0, 2), """water.exe""",
+                               """tides.exe"" -a1=tides.dat -a2=" & SimDir & "res\Run" & Run & "\",
+                               """post.exe"" """ & Root & "Temp\NewDSD_" & (Run - 1) & ".dsd"" """ & Ims & """ """ & SimDir & "figures\Run" & Run & """ map"})
+        Next
+        Expected.AddRange({"Set file=""" & Application.StartupPath & "\temp\Mohid.bat.end""", "echo.>>%file%", "pause"})
+        Assert.Equal(Expected.ToArray(), File.ReadAllLines(Root & "Mohid.bat"))
+        Assert.Equal({"FILE : Hydrodynamic_2.hdf5"}, File.ReadAllLines(Root & "Temp\NewDSD_1.dsd"))
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub PostProcessorOpensModuleResultsAndTimeSeries()
+        Window.TreeView1.SelectedNode = InsertRun(InsertSimulation(NewProject()))
+        Dim Res As String = Path.Combine(Folder, "Simulation_1", "res")
+        File.WriteAllText(Path.Combine(Res, "Hydrodynamic_1.hdf5"), "")
+        Directory.CreateDirectory(Path.Combine(Res, "Run1"))
+        File.WriteAllText(Path.Combine(Res, "Run1", "gauge.srh"), "")
+        Main.lOptions.MohidPost = Recorder()
+        Main.lOptions.MohidTimeSeriesEditor = Path.Combine(Folder, "missing.exe")
+        Window.mnuPostProc.PerformClick()
+        Assert.Equal({"Hydrodynamic", "gauge.srh"}, (From Item As ListViewItem In Window.ListView1.Items Select Item.Text).ToArray())
+
+        OpenModule("Hydrodynamic")
+        ' A time series goes to the time series editor, which says so when it is missing.
+        Answers.Answer(Dialogs.Reply(DialogResult.OK))
+        OpenModule("gauge.srh")
+        Main.lOptions.MohidTimeSeriesEditor = Main.lOptions.MohidPost
+        OpenModule("gauge.srh")
+
+        Dim Root As String = Main.lProject.ProjectDir
+        Dim Lines() As String = Started(2)
+        Assert.Equal(2, Lines.Length)
+        Assert.Contains("hostprogram " & Root & "Simulation_1\res\Hydrodynamic_1.hdf5", Lines)
+        Assert.Contains("hostprogram " & Root & "Simulation_1\res\Run1\gauge.srh", Lines)
         Assert.Equal(0, Answers.Pending)
     End Sub
 
