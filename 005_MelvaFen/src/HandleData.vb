@@ -42,6 +42,7 @@ Module HandleData
             .MappingName = "Sequencial"
             .HeaderText = "Sequencial"
             .Width = 60
+            .AllowNull = False
             .Alignment = HorizontalAlignment.Center
         End With
 
@@ -332,9 +333,10 @@ Module HandleData
             WriteXML()
         End If
 
+        Dim reader As System.Xml.XmlTextReader = Nothing
         Try
             Dim columnindex As Integer
-            Dim reader As New _
+            reader = New _
                 System.Xml.XmlTextReader(FileName)
             ' With no resolver, external DTDs and entities are not fetched while reading.
             reader.XmlResolver = Nothing
@@ -394,6 +396,8 @@ Module HandleData
         Catch e As Exception
 
             MsgBox("The following error occurred: " & e.Message)
+            ' A file that cannot be read is let go too, so that Save can write it again.
+            If reader IsNot Nothing Then reader.Close()
 
         End Try
 

@@ -124,6 +124,8 @@ Public Class Main
         ' Runner is called once right away because Timer1 raises its first Tick only after a full
         ' interval, so tasks already due would otherwise wait 5 seconds.
         HandleData.Runner()
+        ' Mono's grid does not redraw the statuses Runner changes by itself.
+        DataGrid1.Refresh()
     End Sub
 
     Private Sub btnAddTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddTask.Click
@@ -190,6 +192,7 @@ Public Class Main
         ' A Windows Forms timer ticks on the UI thread, so ticks never overlap, but a slow Runner
         ' freezes the form until it returns.
         HandleData.Runner()
+        DataGrid1.Refresh()
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click

@@ -109,6 +109,61 @@ Public Class HandleDataTests
     End Sub
 
     <Fact>
+    Public Sub UnreadableTaskListIsReportedThenSavedAgain()
+        File.WriteAllText(HandleData.FileName, "")
+        Dim Boxes As Integer = 0
+        Using Closer As New Timer With {.Interval = 50}
+            AddHandler Closer.Tick, Sub()
+                                        For Each F As Form In Application.OpenForms
+                                            If F.Modal AndAlso F.DialogResult = DialogResult.None Then
+                                                Boxes += 1
+                                                F.DialogResult = DialogResult.OK
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+            Closer.Start()
+            HandleData.GetDataTable("New", 0)
+            Form.btnSave.PerformClick()
+            HandleData.GetDataTable("New", 0)
+        End Using
+        Assert.Equal(1, Boxes)
+    End Sub
+
+    ' As a click on the Sequencial box of a ticked task.
+    <Fact>
+    Public Sub SequencialBoxIsNeverLeftEmpty()
+        Form.btnAddTask.PerformClick()
+        Tasks().Rows(0)("Sequencial") = True
+        Form.DataGrid1.CurrentCell = New DataGridCell(0, 2)
+        Dim Box As Rectangle = Form.DataGrid1.GetCellBounds(0, 2)
+        Dim Click As New MouseEventArgs(MouseButtons.Left, 1, Box.X + Box.Width \ 2, Box.Y + Box.Height \ 2, 0)
+        GetType(DataGrid).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form.DataGrid1, New Object() {Click})
+        Form.DataGrid1.CurrentCell = New DataGridCell(0, 1)
+
+        Assert.Equal(False, Tasks().Rows(0)("Sequencial"))
+        Form.btnSave.PerformClick()
+        Assert.Equal(1, HandleData.GetDataTable("New", 0).Rows.Count)
+    End Sub
+
+    ' The grid is asked to redraw once Runner has set each status, after Start and on each tick.
+    <Fact>
+    Public Sub StatusesAreRedrawnAsTheRunnerChangesThem()
+        Dim Table As DataTable = Tasks()
+        Table.Rows.Add(1, Path.Combine(Folder, "missing.sh"), False, Date.Now.ToString(), "To Run", "-")
+        Dim Drawn As String = Nothing
+        AddHandler Form.DataGrid1.Invalidated, Sub() Drawn = Table.Rows(0)("Status")
+        Form.btnStart.PerformClick()
+        Assert.Equal("Could not start", Drawn)
+
+        Table.Rows(0)("Status") = "To Run"
+        Drawn = Nothing
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form.Timer1, New Object() {EventArgs.Empty})
+        Assert.Equal("Could not start", Drawn)
+        Form.btnStop.PerformClick()
+    End Sub
+
+    <Fact>
     Public Sub TrayMenuHidesAndShows()
         Form.MenuItem2.PerformClick()
         Assert.False(Form.Visible)
