@@ -1816,7 +1816,8 @@ Public Class Main
 
     ''' <summary>
     ''' Copies RichTextBox1 into the description of whatever CurrentTreeNode refers to. The project
-    ''' is flagged as changed only when the text differs. With no node selected, nothing is stored.
+    ''' is flagged as changed only when the text differs. With no node selected, or when its item
+    ''' was deleted, nothing is stored.
     ''' </summary>
     Private Sub GetDescription()
 
@@ -1835,7 +1836,7 @@ Public Class Main
                     For Each CurrSimulation In Simulations
                         If CurrSimulation.SimID = CurrentTreeNode.SimulationID Then Exit For
                     Next
-                    If Not IsNothing(CurrSimulation) Then
+                    If Not IsNothing(CurrSimulation) AndAlso CurrSimulation.SimID = CurrentTreeNode.SimulationID Then
                         If CurrSimulation.Description <> RichTextBox1.Text Then
 
                             ProjectFileUpToDate = False
@@ -1850,7 +1851,7 @@ Public Class Main
                     For Each CurrRun In CurrSimulation.Runs
                         If CurrRun.RunID = CurrentTreeNode.RunID Then Exit For
                     Next
-                    If Not IsNothing(CurrRun) Then
+                    If Not IsNothing(CurrRun) AndAlso CurrRun.RunID = CurrentTreeNode.RunID Then
                         If CurrRun.Description <> RichTextBox1.Text Then
                             ProjectFileUpToDate = False
                         End If

@@ -22,7 +22,8 @@ Public Class ProjectOptions
     Public Shared NameFromDefinition As RunNameTypes = RunNameTypes.EnterName
     Public Shared OpenMethod As OpenMethods = OpenMethods.ShowDialog
 
-    Public TextEditor As String = ""
+    ' The program's own editor for the tidal file (Simulation) is Notepad, so it is the default here.
+    Public TextEditor As String = "notepad"
     Public MohidPost As String = ""
     Public MohidTimeSeriesEditor As String = ""
     Public MohidGIS As String = ""

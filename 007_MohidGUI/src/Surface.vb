@@ -467,7 +467,6 @@ Public Class Surface
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         Call WriteDataFile()
         Me.DialogResult = Windows.Forms.DialogResult.OK
-        Me.Finalize()
     End Sub
 
     Private Sub Surface_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -140,6 +140,36 @@ Public Class MainTests
         Assert.Equal(0, Answers.Pending)
     End Sub
 
+    ' A cancelled delete changes nothing; after a delete, the pane's text goes to no other item.
+    <Fact>
+    Public Sub DeletedItemsGiveTheirDescriptionToNoOther()
+        Dim Root As TreeNode = NewProject()
+        Dim SimNode As TreeNode = InsertSimulation(Root)
+        Dim First As TreeNode = InsertRun(SimNode), Second As TreeNode = InsertRun(SimNode)
+        Window.TreeView1.SelectedNode = First
+        Window.RichTextBox1.Text = "first run text"
+        Answers.Answer(Dialogs.Reply(DialogResult.Cancel))
+        Window.mnuDelete.PerformClick()
+        Window.TreeView1.SelectedNode = Second
+        Window.RichTextBox1.Text = "second run text"
+        Answers.Answer(Sub(F) CType(F, RemoveItems).ButtonOK.PerformClick())
+        Window.mnuDelete.PerformClick()
+        Window.TreeView1.SelectedNode = SimNode
+        Assert.Equal(1, CType(Main.Simulations(1), Simulation).Runs.Count)
+        Assert.Equal("first run text", GetRun(1).Description)
+
+        Window.RichTextBox1.Text = "simulation text"
+        InsertSimulation(Root)
+        Window.TreeView1.SelectedNode = Root.Nodes(1 - SimNode.Index)
+        Window.RichTextBox1.Text = "other text"
+        Answers.Answer(Sub(F) CType(F, RemoveItems).ButtonOK.PerformClick())
+        Window.mnuDelete.PerformClick()
+        Window.TreeView1.SelectedNode = Root
+        Assert.Equal(1, Main.Simulations.Count)
+        Assert.Equal("simulation text", CType(Main.Simulations(1), Simulation).Description)
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
     <Fact>
     Public Sub ProjectFileRoundTrips()
         Dim SimNode As TreeNode = InsertSimulation(NewProject(), "bathymetry.dat")
@@ -268,6 +298,43 @@ Public Class MainTests
             ProjectOptions.OpenMethod = ProjectOptions.OpenMethods.ShowDialog
         End Try
         Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    ' Surface is ticked in a new run; an empty data file spares its "does not exist" message.
+    <Fact>
+    Public Sub SurfaceOpensAgainAfterOK()
+        Window.TreeView1.SelectedNode = InsertSimulation(NewProject())
+        Answers.Answer(Sub(F)
+                           With CType(F, Run)
+                               .chkListModules.SetItemChecked(.chkListModules.Items.IndexOf("Surface"), True)
+                               .ButtonOK.PerformClick()
+                           End With
+                       End Sub)
+        Window.mnuInsertRun.PerformClick()
+        Window.TreeView1.SelectedNode = Window.TreeView1.SelectedNode.Nodes(0)
+        File.WriteAllText(DataFile("Surface_1.dat"), "")
+        Answers.Answer(Sub(F) CType(F, Surface).ButtonOK.PerformClick(),
+                       Sub(F) CType(F, Surface).ButtonCancel.PerformClick())
+        OpenModule("Surface")
+        Assert.NotEmpty(File.ReadAllText(DataFile("Surface_1.dat")))
+        OpenModule("Surface")
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    ' With no ProjectOptions.dat, a module without a dialog opens in Notepad.
+    <Fact>
+    Public Sub ModuleWithoutDialogOpensInNotepadOnANewInstall()
+        Window.TreeView1.SelectedNode = InsertRun(InsertSimulation(NewProject()))
+        Dim Installed As ProjectOptions = Main.lOptions, SearchPath As String = Environment.GetEnvironmentVariable("PATH")
+        Main.lOptions = New ProjectOptions(Folder)
+        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(Recorder()) & ":" & SearchPath)
+        Try
+            OpenModule("Turbulence")
+            Assert.Equal({"notepad " & Main.lProject.ProjectDir & "Simulation_1\data\Turbulence_1.dat"}, Started(1))
+        Finally
+            Main.lOptions = Installed
+            Environment.SetEnvironmentVariable("PATH", SearchPath)
+        End Try
     End Sub
 
     <Fact>
