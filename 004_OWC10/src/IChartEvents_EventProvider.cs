@@ -78,7 +78,7 @@ namespace OWC10
 			{
 				// The count is read before removal. The break right after RemoveAt keeps the loop
 				// from using it once the list has shrunk.
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -128,7 +128,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -173,7 +173,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -218,7 +218,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -263,7 +263,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -308,7 +308,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -353,7 +353,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -398,7 +398,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -443,7 +443,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -488,7 +488,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -533,7 +533,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -578,7 +578,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -623,7 +623,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -668,7 +668,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -713,7 +713,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -758,7 +758,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -803,7 +803,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -848,7 +848,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -893,7 +893,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -938,7 +938,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -983,7 +983,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -1028,7 +1028,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -1073,7 +1073,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -1118,7 +1118,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -1163,7 +1163,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
@@ -1208,7 +1208,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int helperCount = m_aEventSinkHelpers.Count;
+				int helperCount = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
 				for(int i = 0; i < helperCount; i++)
 				{
 					IChartEvents_SinkHelper eventSink = (IChartEvents_SinkHelper)m_aEventSinkHelpers[i];
