@@ -113,7 +113,7 @@ namespace OWC10
                     // Count covers the helpers of every event, not only BeforeScreenTip. It is
                     // read once, which is enough because the loop stops right after the first
                     // removal.
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     // With no helpers registered at all, the accessor does nothing.
                     if ((0 < count))
@@ -198,7 +198,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -265,7 +265,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -331,7 +331,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -395,7 +395,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -459,7 +459,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -523,7 +523,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -587,7 +587,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -651,7 +651,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -714,7 +714,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -778,7 +778,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -842,7 +842,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -906,7 +906,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -969,7 +969,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1032,7 +1032,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1095,7 +1095,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1159,7 +1159,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1222,7 +1222,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1286,7 +1286,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1350,7 +1350,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1413,7 +1413,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1477,7 +1477,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1540,7 +1540,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1604,7 +1604,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1668,7 +1668,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1731,7 +1731,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1795,7 +1795,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1859,7 +1859,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
@@ -1923,7 +1923,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = ((null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count);
                     int index = 0;
                     if ((0 < count))
                     {
