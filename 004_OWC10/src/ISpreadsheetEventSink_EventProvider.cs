@@ -112,7 +112,7 @@ namespace OWC10
 			{
 				// Captured before any removal. The loop breaks right after RemoveAt, so it never
 				// reads the shifted indices or the stale bound.
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -164,7 +164,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -209,7 +209,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -255,7 +255,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -300,7 +300,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -345,7 +345,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -390,7 +390,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -435,7 +435,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -480,7 +480,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -526,7 +526,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -571,7 +571,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -616,7 +616,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -661,7 +661,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -706,7 +706,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -751,7 +751,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -796,7 +796,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -841,7 +841,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -886,7 +886,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -931,7 +931,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -976,7 +976,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1021,7 +1021,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1066,7 +1066,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1111,7 +1111,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1156,7 +1156,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1201,7 +1201,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1246,7 +1246,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1291,7 +1291,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1336,7 +1336,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1381,7 +1381,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1426,7 +1426,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
@@ -1471,7 +1471,7 @@ namespace OWC10
 		{
 			lock(this)
 			{
-				int size = m_aEventSinkHelpers.Count;
+				int size = (null == m_aEventSinkHelpers) ? 0 : m_aEventSinkHelpers.Count;
 				for (int i = 0; i < size; i++)
 				{
 					ISpreadsheetEventSink_SinkHelper tmp = (ISpreadsheetEventSink_SinkHelper)m_aEventSinkHelpers[i];
