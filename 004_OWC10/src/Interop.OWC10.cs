@@ -113,7 +113,7 @@ namespace OWC10
             System.Threading.Monitor.Enter(this);
  try {
                 int tmp_index = 0;
-                int tmp_Count = m_aEventSinkHelpers.Count;
+                int tmp_Count = ((m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count);
                 for (
  ; (tmp_index < tmp_Count); tmp_index = (tmp_index + 1)) {
                     _NavigationEvent_SinkHelper tmp_EventSinkHelper = ((_NavigationEvent_SinkHelper)(m_aEventSinkHelpers[tmp_index]));
