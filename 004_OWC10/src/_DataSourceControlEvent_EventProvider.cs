@@ -107,7 +107,7 @@ namespace OWC10
 			{
 				// The count is taken before any removal. The loop breaks right after RemoveAt, so
 				// the shifted indices are never read.
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -170,7 +170,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -225,7 +225,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -280,7 +280,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -335,7 +335,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -390,7 +390,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -445,7 +445,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -500,7 +500,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -555,7 +555,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -610,7 +610,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -665,7 +665,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -720,7 +720,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -775,7 +775,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -830,7 +830,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -885,7 +885,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -940,7 +940,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -995,7 +995,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -1050,7 +1050,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -1105,7 +1105,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -1160,7 +1160,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -1215,7 +1215,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
@@ -1270,7 +1270,7 @@ namespace OWC10
 			Monitor.Enter(this) ;
 			try
 			{
-				int size = m_aEventSinkHelpers.Count ;
+				int size = ( m_aEventSinkHelpers == null ) ? 0 : m_aEventSinkHelpers.Count ;
 				for ( int index = 0 ; index < size ; index ++ )
 				{
 					_DataSourceControlEvent_SinkHelper tmp = (_DataSourceControlEvent_SinkHelper)(m_aEventSinkHelpers[index]);
