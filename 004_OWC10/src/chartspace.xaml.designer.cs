@@ -85,7 +85,7 @@ namespace OWC10
                 System.Threading.Monitor.Enter(this);
                 try
                 {
-                    int count = m_aEventSinkHelpers.Count;
+                    int count = m_aEventSinkHelpers == null ? 0 : m_aEventSinkHelpers.Count;
                     int i = 0;
                     if (0 < count)
                     {
