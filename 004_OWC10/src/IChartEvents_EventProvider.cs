@@ -29,11 +29,11 @@ namespace OWC10
 			// These 16 bytes name the event interface whose connection point is requested.
 			// Guid(byte[]) reads the first three fields little-endian, so the bytes cannot be
 			// reordered or rewritten as a GUID string without that same conversion.
-			Guid g = new Guid(new byte[]{(byte)122,(byte)154,(byte)179,(byte)245,(byte)128,(byte)20,(byte)211,(byte)17,(byte)133,(byte)73,(byte)0,(byte)192,(byte)79,(byte)172,(byte)103,(byte)215});
+			Guid g = new Guid(new byte[]{122,154,179,245,128,20,211,17,133,73,0,192,79,172,103,215});
 			// A failing lookup surfaces as an exception before either field is assigned, so the
 			// next add tries Init again.
 			m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			m_aEventSinkHelpers = new ArrayList();
 		}
 

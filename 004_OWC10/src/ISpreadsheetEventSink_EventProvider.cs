@@ -54,13 +54,13 @@ namespace OWC10
 			// The lookup finds a connection point only for an interface ID the component exposes
 			// for its outgoing events.
 			Guid tmpGUID = new Guid(new Byte[] {
-												   (Byte)117, (Byte)154, (Byte)179, 
-												   (Byte)245, (Byte)128, (Byte)20, 
-												   (Byte)211, (Byte)17, (Byte)133, 
-												   (Byte)73, (Byte)0, (Byte)192, 
-												   (Byte)79, (Byte)172, (Byte)103, (Byte)215 });
+												   117, 154, 179, 
+												   245, 128, 20, 
+												   211, 17, 133, 
+												   73, 0, 192, 
+												   79, 172, 103, 215 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tmp);
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp;
+			m_ConnectionPoint = tmp;
 			// Created only after the lookup succeeds, so a failed lookup never leaves a list
 			// without a connection point.
 			m_aEventSinkHelpers = new ArrayList();

@@ -56,7 +56,7 @@ namespace OWC10
 				                                          215});
 			// Fails here, not at construction, if the container does not expose this interface.
 			m_ConnectionPointContainer.FindConnectionPoint( ref tmpGUID , out tmp ) ;
-			m_ConnectionPoint = (UCOMIConnectionPoint)tmp ;
+			m_ConnectionPoint = tmp ;
 			// A fresh list is started each time the connection is re-established.
 			m_aEventSinkHelpers = new ArrayList() ;
 		}

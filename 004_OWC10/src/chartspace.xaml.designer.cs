@@ -31,29 +31,28 @@ namespace OWC10
         {
             System.Runtime.InteropServices.UCOMIConnectionPoint pUCOMIConnectionPoint = null;
             System.Guid guid;
-            byte[] temp0 = new byte[16];
-            temp0[0] = 99;
-            temp0[1] = 16;
-            temp0[2] = 137;
-            temp0[3] = 184;
-            temp0[4] = 0;
-            temp0[5] = 43;
-            temp0[6] = 236;
-            temp0[7] = 72;
-            temp0[8] = 149;
-            temp0[9] = 127;
-            temp0[10] = 109;
-            temp0[11] = 235;
-            temp0[12] = 234;
-            temp0[13] = 222;
-            temp0[14] = 157;
-            temp0[15] = 139;
-            guid = new System.Guid(temp0);
+            byte[] guidBytes = new byte[16];
+            guidBytes[0] = 99;
+            guidBytes[1] = 16;
+            guidBytes[2] = 137;
+            guidBytes[3] = 184;
+            guidBytes[4] = 0;
+            guidBytes[5] = 43;
+            guidBytes[6] = 236;
+            guidBytes[7] = 72;
+            guidBytes[8] = 149;
+            guidBytes[9] = 127;
+            guidBytes[10] = 109;
+            guidBytes[11] = 235;
+            guidBytes[12] = 234;
+            guidBytes[13] = 222;
+            guidBytes[14] = 157;
+            guidBytes[15] = 139;
+            guid = new System.Guid(guidBytes);
             m_ConnectionPointContainer.FindConnectionPoint(ref guid,
                 out pUCOMIConnectionPoint);
 
-            m_ConnectionPoint =
-                (System.Runtime.InteropServices.UCOMIConnectionPoint)pUCOMIConnectionPoint;
+            m_ConnectionPoint = pUCOMIConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         public event IRangeEvents_ChangeEventHandler Change
