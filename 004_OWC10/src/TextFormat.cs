@@ -7,7 +7,7 @@ namespace OWC10
 	/// TypeLibType flags 0x10 and 0x40 are hidden and dual; the interface is IUnknown-based, so
 	/// member order must match the vtable exactly.
 	/// </summary>
-	[TypeLibType((short)((short)0x0010 | (short)0x0040))]
+	[TypeLibType((short)(0x0010 | 0x0040))]
 	[InterfaceType((short)1)]
 	[Guid("58573A81-5025-11D3-BE84-0050041DB15A")]
 	[ComImport]

@@ -8,7 +8,7 @@ namespace OWC10
 	/// the DispIds.
 	/// </summary>
 	[Guid("8966D336-AACA-4ADB-9315-F3A541B16917")]
-	[TypeLibType((short)((short)0x0010 | (short)0x0040 | (short)0x0080 | (short)0x1000))]
+	[TypeLibType((short)(0x0010 | 0x0040 | 0x0080 | 0x1000))]
 	[ComImport]
 	public interface TipProvider
 	{

@@ -7,7 +7,7 @@ namespace OWC10
 	/// Members are declared in vtable order, so reordering them breaks calls through early binding.
 	/// </summary>
 	[Guid("F5B39B0B-1480-11D3-8549-00C04FAC67D7")]
-	[TypeLibType((short)((short)0x0040 | (short)0x0080 | (short)0x1000))]
+	[TypeLibType((short)(0x0040 | 0x0080 | 0x1000))]
 	[ComImport]
 	public interface TitleBar
 	{

@@ -5,7 +5,7 @@ namespace OWC10
 {
 	[Guid("8C950530-C84C-11D2-8F2D-00600893B533")]
 	[ComImport]
-	[TypeLibType((short)((short)0x0010 | (short)0x0040 | (short)0x0080 | (short)0x1000))]
+	[TypeLibType((short)(0x0010 | 0x0040 | 0x0080 | 0x1000))]
 	public interface ViewObject
 	{
 		/// <summary>

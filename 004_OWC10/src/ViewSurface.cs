@@ -7,7 +7,7 @@ namespace OWC10
 	/// IUnknown-only interface (InterfaceType 1), so declaration order is the vtable layout and
 	/// must not change.
 	/// </summary>
-	[ComImport, TypeLibType((short)((short)0x0010 | (short)0x0040 | (short)0x0080)), InterfaceType((short)1), Guid("EE658610-D8B3-11D2-8F30-00600893B533")]
+	[ComImport, TypeLibType((short)(0x0010 | 0x0040 | 0x0080)), InterfaceType((short)1), Guid("EE658610-D8B3-11D2-8F30-00600893B533")]
 	public interface ViewSurface
 	{
 		
