@@ -44,15 +44,15 @@ Public Class EuropeanCenter
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         If ECMWFOriginal.File = Nothing Then
             MsgBox("Please define original ECMWF file.", , "Missing file")
-            ' This runs after the OK button has set the result, so the dialog closes as cancelled
-            ' instead.
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            ' This runs after the OK button has set the result, so the result is cleared to keep
+            ' the dialog open.
+            Me.DialogResult = Windows.Forms.DialogResult.None
         ElseIf ECMWFGrid.File = Nothing Then
             MsgBox("Please define name of ECMWF grid file.", , "Missing file")
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.DialogResult = Windows.Forms.DialogResult.None
         ElseIf ECMWFOutput.File = Nothing Then
             MsgBox("Please define output HDF5 file.", , "Missing file")
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.DialogResult = Windows.Forms.DialogResult.None
         Else
         End If
     End Sub

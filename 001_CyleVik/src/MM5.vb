@@ -50,17 +50,17 @@ Public Class MM5
             MsgBox("Please define original MM5 file.", 0 + 0 + 0, "Missing file")
             ' ButtonOK carries DialogResult OK, so without this the dialog would close as accepted
             ' with a file missing.
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
         If MM5Grid.File = vbNullString Then
             MsgBox("Please define name to new MM5 grid file.", 0 + 0 + 0, "Missing file")
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
         If MM5Output.File = vbNullString Then
             MsgBox("Please define output HDF5 file.", 0 + 0 + 0, "Missing file")
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
     End Sub

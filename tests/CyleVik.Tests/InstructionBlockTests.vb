@@ -99,7 +99,7 @@ Public Class InstructionBlockTests
                                                     End Sub)))
         Assert.Empty(Lines)
 
-        ' OK refuses the dialog: it closes as cancelled, so nothing is saved.
+        ' OK refuses the dialog: it stays open for the missing file, so nothing is saved yet.
         MM5.Show()
         Europe.Show()
         Assert.Equal({"Missing file", "Missing file"},
@@ -107,8 +107,8 @@ Public Class InstructionBlockTests
                                   MM5.ButtonOK.PerformClick()
                                   Europe.ButtonOK.PerformClick()
                               End Sub))
-        Assert.Equal(DialogResult.Cancel, MM5.DialogResult)
-        Assert.Equal(DialogResult.Cancel, Europe.DialogResult)
+        Assert.Equal(DialogResult.None, MM5.DialogResult)
+        Assert.Equal(DialogResult.None, Europe.DialogResult)
         MM5.Dispose()
         Europe.Dispose()
     End Sub
