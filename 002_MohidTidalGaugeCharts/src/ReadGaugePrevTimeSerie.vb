@@ -76,10 +76,11 @@ Public Class ReadGaugePrevTimeSerie
                     temporary_DateTime(BufferLineActual) = TimeSeries
                     TemporaryDateTime(BufferLineActual) = BufferLineItems(7)
                     nCount = nCount + 1
+                    nLast = BufferLineActual
                 End If
 
                 If TimeSeries > EndDate Then
-                    ' nLast is set only here, so the file must run beyond EndDate.
+                    ' nLast is the row just before the first one past EndDate.
                     nLast = BufferLineActual - 1
                     Exit For
                 End If
@@ -97,10 +98,9 @@ Public Class ReadGaugePrevTimeSerie
             For BufferLineActual = 1 To nCount
                 TideData(BufferLineActual) = TemporaryDateTime(nFirst - 1 + BufferLineActual)
                 DateTime(BufferLineActual) = temporary_DateTime(nFirst - 1 + BufferLineActual)
-                ' Hours since the first sample, built from day of month, hour, minute and second
-                ' only, so offsets hold within one month. A sample at 06:30 on the same day as a
-                ' 00:00 start gives 6.5.
-                TimeHours(BufferLineActual) = DateTime(BufferLineActual).Day * 24 + DateTime(BufferLineActual).Hour + DateTime(BufferLineActual).Minute / 60 + DateTime(BufferLineActual).Second / 3600 - DateTime(1).Day * 24 - DateTime(1).Hour - DateTime(1).Minute / 60 - DateTime(1).Second / 3600
+                ' Hours since the first sample, taken from the full date and time difference. A
+                ' sample at 06:30 on the same day as a 00:00 start gives 6.5.
+                TimeHours(BufferLineActual) = CSng((DateTime(BufferLineActual) - DateTime(1)).TotalHours)
                 TimeDays(BufferLineActual) = TimeHours(BufferLineActual) / 24
             Next
 
