@@ -81,19 +81,21 @@ Partial Public Class TidalChart
 
 
         'atribuir valores as series gauge, Nível e Temp
-        For i = 0 To UBound(TimeSerieFromModel.ModelData, 1) - 1
-            TimeLine(i) = TimeSerieFromGauge.TimeHours(i + 1)
+        Dim GaugeCount As Integer = UBound(TimeSerieFromGauge.TideData)
+        Dim GaugeTimeLine(GaugeCount - 1) As Object
+        Dim GaugeValueLine(GaugeCount - 1) As Object
+        For i = 0 To GaugeCount - 1
+            GaugeTimeLine(i) = TimeSerieFromGauge.TimeHours(i + 1)
         Next i
 
-        ' The gauge arrays are read up to the model row count, so the gauge series must hold at
-        ' least that many samples inside the model window.
-        For i = 0 To UBound(TimeSerieFromModel.ModelData, 1) - 1
-            ValueLine(i) = TimeSerieFromGauge.TideData(i + 1)
+        ' The gauge arrays are read up to their own sample count inside the model window.
+        For i = 0 To GaugeCount - 1
+            GaugeValueLine(i) = TimeSerieFromGauge.TideData(i + 1)
         Next i
 
 
-        ChartSpace1.Charts(0).SeriesCollection(1).SetData(OWC10.ChartDimensionsEnum.chDimXValues, ChartConstants.chdataliteral, TimeLine) 'primeiro e' o x depois o y, neste caso Temp e' o x
-        ChartSpace1.Charts(0).SeriesCollection(1).SetData(OWC10.ChartDimensionsEnum.chDimYValues, ChartConstants.chDataLiteral, ValueLine)
+        ChartSpace1.Charts(0).SeriesCollection(1).SetData(OWC10.ChartDimensionsEnum.chDimXValues, ChartConstants.chdataliteral, GaugeTimeLine) 'primeiro e' o x depois o y, neste caso Temp e' o x
+        ChartSpace1.Charts(0).SeriesCollection(1).SetData(OWC10.ChartDimensionsEnum.chDimYValues, ChartConstants.chDataLiteral, GaugeValueLine)
 
         Year = CStr(TimeSerieFromModel.InitialDate.Year)
         ' Month and day are zero-padded so the name is always yyyyMMdd, e.g. day 5 of month 3
