@@ -118,10 +118,11 @@ Public Class TimeSerieEditor
                 Dim ChkItem As Object
                 ' The column is found by counting list items, starting from 7. For example, a
                 ' checked item third in the list gives ColNumber 10, which matches PropName(10).
-                ' If two names are the same, the first one wins.
+                ' Counting stops at the list position of the current checked item, so names that
+                ' are the same still map to their own columns.
                 For Each ChkItem In ChkProperties.Items
                     ColNumber = ColNumber + 1
-                    If CType(ChkItem, String).Equals(CType(ChkItemChecked, String)) Then Exit For
+                    If ColNumber - 8 = ChkProperties.CheckedIndices(j) Then Exit For
                 Next
                 For i = 0 To TimeSerieSize - 1
                     YPoints(i) = ModelData(i + 1, ColNumber)
