@@ -8,7 +8,7 @@ Public Class ExecuteMohid
     Inherits System.Windows.Forms.Form
     Dim RootDir As String
     ''' <summary>
-    ''' Filled only by WriteNomFichs during the tree walk. This class never removes entries.
+    ''' Filled only by WriteNomFichs during the tree walk, and emptied before each walk.
     ''' </summary>
     Dim RunsToExecute As New Collection
 
@@ -59,8 +59,8 @@ Public Class ExecuteMohid
 
         SelectedItems = 0
 
-        ' Item(0) throws when the tree has no top-level nodes.
-        TempNode = CType(Me.TreeView1.Nodes.Item(0), myTreeNode)
+        ' Item(0) would throw when the tree has no top-level nodes, so it is read only when one exists.
+        If Me.TreeView1.Nodes.Count > 0 Then TempNode = CType(Me.TreeView1.Nodes.Item(0), myTreeNode)
 
         Do Until IsNothing(TempNode)
             If TempNode.Checked Then SelectedItems = SelectedItems + 1
@@ -96,6 +96,7 @@ Public Class ExecuteMohid
         Dim StrippedName As String
         Dim ImageName As String
         Dim k As Integer
+        Dim LogNum As Long
         Dim flag As Boolean
 
         Dim SolutionStr As String
@@ -120,6 +121,7 @@ Public Class ExecuteMohid
                     TreeFile = Nothing
                 End If
 
+                RunsToExecute = New Collection
                 IterateThroughTree(TempNode, 1, TreeFile)
                 If Me.chkRunMohid.Checked Then TreeFile.Finish()
 
@@ -154,6 +156,7 @@ Public Class ExecuteMohid
                     'loops will get confused.
                     If RunsinGroup(CurrentRunsinGroup) <> 0 And RunsinGroup(CurrentRunsinGroup) <> MaxRunsinGroup Then
                         MsgBox("You must select the same amount of runs in each simulation", MsgBoxStyle.Critical, "Error")
+                        EndBatchFile.Finish()
                         Exit Sub
                     End If
                 Next
@@ -227,13 +230,13 @@ Public Class ExecuteMohid
                             ' File existence is checked while the script is written, not when it
                             ' runs. If MessagesOutput.log and MessagesOutput_1.log exist, output
                             ' goes to MessagesOutput_2.log.
-                            If Not System.IO.File.Exists(RootDir & TempNode.Text & "\exe\MessagesOutput.log") Then
+                            If CurrentRunsinGroup = 1 And Not System.IO.File.Exists(RootDir & TempNode.Text & "\exe\MessagesOutput.log") Then
                                 EndBatchFile.WriteDataLine("""" & SolutionStr & """" & " > " & "MessagesOutput.log")
                             Else
                                 Dim FileNum As Long
                                 Dim FileExists As Boolean
 
-                                FileNum = 0
+                                FileNum = LogNum
                                 FileExists = True
                                 Do While FileExists = True
                                     FileNum = FileNum + 1
@@ -241,6 +244,7 @@ Public Class ExecuteMohid
                                         FileExists = False
                                     End If
                                 Loop
+                                LogNum = FileNum
 
                                 EndBatchFile.WriteDataLine("""" & SolutionStr & """" & " >" & "MessagesOutput_" & Format(FileNum, "G") & ".log")
                             End If
@@ -583,7 +587,7 @@ Public Class ExecuteMohid
 
         ' The entry is added even when no Nomfich was written just now. In that case the script
         ' copies whatever Nomfich_<RunID>.dat already exists.
-        RunExec = New RunExecution(CurSim.SimID, RunID, "copy " & RootDir & CurSim.SimDir & "\data\Nomfich_" & Format(RunID, "G") & ".dat " & RootDir & CurSim.SimDir & "\exe\Nomfich.dat", CurRun.txtRunName.Text)
+        RunExec = New RunExecution(CurSim.SimID, RunID, "copy """ & RootDir & CurSim.SimDir & "\data\Nomfich_" & Format(RunID, "G") & ".dat"" """ & RootDir & CurSim.SimDir & "\exe\Nomfich.dat""", CurRun.txtRunName.Text)
 
         RunsToExecute.Add(RunExec)
 
@@ -610,7 +614,7 @@ Public Class ExecuteMohid
             Else
 
                 TreeFile.WriteDataLine("exe " & Trinet.Networking.ShareCollection.PathToUnc(Main.lOptions.MohidWater))
-                TreeFile.WriteDataLine("map " & RootDir & TreeView1.Nodes.Item(0).Text)
+                TreeFile.WriteDataLine("map " & RootDir & CurSim.TNode.Text)
                 TreeFile.WriteDataLine("hosts")
 
             End If

@@ -379,7 +379,7 @@ Public Class MainTests
         ' its images from a copy of the DSD pointed at its results; then the mark that 005 waits for.
         Dim Expected As New List(Of String)
         For Run As Integer = 1 To 2
-            Expected.AddRange({"copy " & SimDir & "data\Nomfich_" & Run & ".dat " & SimDir & "exe\Nomfich.dat",
+            Expected.AddRange({"copy """ & SimDir & "data\Nomfich_" & Run & ".dat"" """ & SimDir & "exe\Nomfich.dat""",
                                "cd """ & SimDir & "exe""", Root.Substring(0, 2), """water.exe""",
                                """tides.exe"" -a1=tides.dat -a2=" & SimDir & "res\Run" & Run & "\",
                                """post.exe"" """ & Root & "Temp\NewDSD_" & (Run - 1) & ".dsd"" """ & Ims & """ """ & SimDir & "figures\Run" & Run & """ map"})
