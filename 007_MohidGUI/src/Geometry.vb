@@ -79,7 +79,7 @@ Public Class Geometry
         NewDomain.txtID.Text = Domains.Count + 1
 
         If NewDomain.ShowDialog(Me) = DialogResult.OK Then
-            Domains.Add(NewDomain, , 1)
+            If Domains.Count = 0 Then Domains.Add(NewDomain) Else Domains.Add(NewDomain, , 1)
         Else
             ' A cancelled domain is never added, so it is disposed here.
             NewDomain.Dispose()
@@ -95,6 +95,7 @@ Public Class Geometry
 
     Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
         ' ListBox index starts at 0 and Collection at 1
+        CType(Domains.Item(ListDomains.SelectedIndex + 1), GeometryDomain).Dispose()
         Domains.Remove(ListDomains.SelectedIndex + 1)
         ' Renumbering keeps the IDs a contiguous Count..1 run after a removal.
         UpDateDomainIDs()
@@ -103,6 +104,7 @@ Public Class Geometry
 
     Private Sub ButtonClearAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClearAll.Click
         For Each GeomDomain As GeometryDomain In Domains
+            CType(Domains.Item(1), GeometryDomain).Dispose()
             Domains.Remove(1)
         Next
         UpdateListBox()
@@ -326,6 +328,7 @@ Public Class Geometry
         ' The upper bound is evaluated once, so removing item 1 Count times empties the
         ' collection.
         For I As Integer = 1 To Domains.Count
+            CType(Domains.Item(1), GeometryDomain).Dispose()
             Domains.Remove(1)
         Next
     End Sub
