@@ -168,10 +168,10 @@ Partial Public Class Hydrodynamic
         ' they were.
         If Found = 1 Then
             chkHDF.Checked = True
-            ' OUTPUT_TIME holds the first output time and the interval, separated by a space. For
-            ' example, "0 3600" gives txtHDFFirst "0" and txtHDFDT "3600". A value with no space
-            ' makes IndexOf return -1 and Substring throw. That ends the read in
-            ' Hydrodynamic_Load, so TLAG_FILE and BRFORCE keep their designer defaults.
+            ' OUTPUT_TIME holds the first output time and the interval, separated by a space or a
+            ' tab. For example, "0 3600" gives txtHDFFirst "0" and txtHDFDT "3600". The space added
+            ' at the end makes a value with no separator, such as "0", give an empty txtHDFDT.
+            Cadena = Cadena.Replace(ControlChars.Tab, " ") & " "
             OutputOptions.txtHDFFirst.Text = Cadena.Substring(0, Cadena.IndexOf(" "))
             OutputOptions.txtHDFDT.Text = Trim(Cadena.Substring(Cadena.IndexOf(" ")))
         End If
