@@ -571,7 +571,7 @@ Partial Class Main
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.DefaultExt = "*.moh"
+        Me.OpenFileDialog1.DefaultExt = "moh"
         Me.OpenFileDialog1.Filter = "Mohid File|*.moh|Old Mohid Files|*.m2k|All Files|*.*"
         Me.OpenFileDialog1.Title = "Select Project File"
         '
