@@ -9,9 +9,8 @@ Public Class Main
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
-        ' Must follow InitializeComponent, because OpenProject fills TreeView1 and the recent-file
-        ' menu items.
-        ReadCommandLine()
+        ' ReadCommandLine is called from Main_Load, once the recent-file menu items have been
+        ' restored, because OpenProject fills TreeView1 and those menu items.
         'Add any initialization after the InitializeComponent() call
 
     End Sub
@@ -157,12 +156,16 @@ Public Class Main
         Dim NewSimulation As New Simulation
         Dim AuxString As String, TreeSimDir As String
         Dim PosChar As Integer
+        Dim AuxSim As Simulation
 
         'Add Simulation Values
         NewSimulation.PrevID = CurrentTreeNode.SimulationID
-        ' The new ID is one past the current number of simulations. With 3 simulations, the new
-        ' one gets 4.
+        ' The new ID is at least one past the current number of simulations, and above every ID
+        ' in use. With IDs 1, 2 and 4, the new one gets 5.
         NewSimulation.SimID = Simulations.Count + 1
+        For Each AuxSim In Simulations
+            If AuxSim.SimID >= NewSimulation.SimID Then NewSimulation.SimID = AuxSim.SimID + 1
+        Next
         NewSimulation.txtSimulationName.Text = "Simulation_" & Format(Simulations.Count + 1, "G")
 
         If NewSimulation.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -385,7 +388,7 @@ Public Class Main
                 ' parent's SimDir, so the recursive Directory.Delete of the top node removes it.
                 RemoveChildSimulations(TNode, True, DeleteFiles)
             ElseIf TNode.TreeType = myTreeNode.TypeData Then
-                RemoveChildRuns(TNode, False, DeleteFiles)
+                RemoveChildRuns(TNode, True, DeleteFiles)
             End If
         End If
 
@@ -397,7 +400,7 @@ Public Class Main
                 If TNode.TreeType = myTreeNode.TypeSimulation Then
                     RemoveChildSimulations(TNode, True, DeleteFiles)
                 ElseIf TNode.TreeType = myTreeNode.TypeData Then
-                    RemoveChildRuns(TNode, False, DeleteFiles)
+                    RemoveChildRuns(TNode, True, DeleteFiles)
                 End If
             End If
         End If
@@ -767,6 +770,7 @@ Public Class Main
             ' loaded.
             Dim AFS As New System.IO.FileStream(lProject.ProjectFile, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None)
             If AFS.Length = 0 Then
+                AFS.Close()
             Else
                 AFS.Close()
             End If
@@ -811,6 +815,7 @@ Public Class Main
                 If SaveFileDialog1.FileName = "" Then
                     Exit Sub
                 Else
+                    If Not IsNothing(FS) Then FS.Close()
                     lProject.ProjectFile = SaveFileDialog1.FileName
                     SaveProjectFile()
                 End If
@@ -1311,8 +1316,8 @@ Public Class Main
 #Region " Menu state "
 
     ''' <summary>
-    ''' Restores window layout and recent files from the registry with fallback defaults, then shows
-    ''' the splash dialog modally.
+    ''' Restores window layout and recent files from the registry with fallback defaults, opens a
+    ''' project given on the command line, then shows the splash dialog modally.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -1327,6 +1332,8 @@ Public Class Main
         mnuRecent2.Text = GetSetting("Mohid GUI", "Recent", "File2", "")
         mnuRecent3.Text = GetSetting("Mohid GUI", "Recent", "File3", "")
         mnuRecent4.Text = GetSetting("Mohid GUI", "Recent", "File4", "")
+
+        ReadCommandLine()
 
         Dim AboutDlg As New Splash()
         AboutDlg.ShowDialog()
