@@ -47,7 +47,7 @@ Public Class Project
     ''' closes it.
     ''' </summary>
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
-        If File.Exists(TextBox2.Text) Then
+        If File.Exists(CStr(IIf(Len(TextBox3.Text) = 3, TextBox3.Text, TextBox3.Text & "\")) & TextBox2.Text) Then
             ' No and Cancel both abort, so the user can edit the file name without the dialog
             ' closing.
             If MsgBox("File " & TextBox2.Text & " already exists. Overwrite?", _
