@@ -93,6 +93,8 @@ Public Class Surface
                 CurrentProperty.ShowDialog(Me)
             End If
         Next
+
+        Update_ListBox()
     End Sub
     
     ''' <summary>
@@ -148,6 +150,7 @@ Public Class Surface
         For i = 1 To SurfaceProperties.Count
             ' Count is read once when the loop starts, so removing item 1 that many times empties
             ' the collection. For example, with 3 items it removes item 1 three times.
+            CType(SurfaceProperties(1), SurfaceProperty).Dispose()
             SurfaceProperties.Remove(1)
         Next
 
@@ -230,7 +233,7 @@ Public Class Surface
                             End If
 
                         Else
-                            FileObj.WriteDataLine("EU_CENTER", "ASCII_COL")
+                            FileObj.WriteDataLine("FILE_FORMAT", "EU_CENTER")
                         End If
                     End If
                 Else
@@ -292,7 +295,7 @@ Public Class Surface
         ' The parameterless constructor leaves Datafile as Nothing. File.Exists then returns False
         ' and this message is shown.
         If Not File.Exists(Datafile) Then
-            MsgBox("Datafile " & Datafile & " does not exist!", MsgBoxStyle.Information + MsgBoxStyle.Information, "Information")
+            MsgBox("Datafile " & Datafile & " does not exist!", MsgBoxStyle.OKOnly + MsgBoxStyle.Information, "Information")
         Else
             'Instance reader object
             m_EnterData = New Mohid_Base.EnterData(Datafile)
@@ -475,6 +478,7 @@ Public Class Surface
         ' This runs on every close, OK or Cancel, and empties the collection the same way
         ' ButtonClearAll does.
         For i = 1 To SurfaceProperties.Count
+            CType(SurfaceProperties(1), SurfaceProperty).Dispose()
             SurfaceProperties.Remove(1)
         Next
 
