@@ -426,7 +426,7 @@ Partial Public Class SurfaceProperty
         Me.txtBoxesValue2.Size = New System.Drawing.Size(152, 20)
         Me.txtBoxesValue2.TabIndex = 6
         Me.txtBoxesValue2.Text = ""
-        Me.ToolTip1.SetToolTip(Me.txtBoxesValue2, "Values for each box (Y direction).\n Seperate by spaces.")
+        Me.ToolTip1.SetToolTip(Me.txtBoxesValue2, "Values for each box (Y direction)." & vbCrLf & "Seperate by spaces.")
         '
         'Label9
         '
@@ -444,7 +444,7 @@ Partial Public Class SurfaceProperty
         Me.txtBoxesValue1.Size = New System.Drawing.Size(152, 20)
         Me.txtBoxesValue1.TabIndex = 4
         Me.txtBoxesValue1.Text = ""
-        Me.ToolTip1.SetToolTip(Me.txtBoxesValue1, "Values for each box (1D or X direction).\n Seperate by spaces.")
+        Me.ToolTip1.SetToolTip(Me.txtBoxesValue1, "Values for each box (1D or X direction)." & vbCrLf & "Seperate by spaces.")
         '
         'Label8
         '
