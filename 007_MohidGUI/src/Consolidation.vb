@@ -91,9 +91,10 @@ Public Class Consolidation
             .GetDataStr("OUTPUT_TIME", auxStr, 1, IntValue)
             If IntValue = 1 Then
                 chkHDF.Checked = True
-                ' OUTPUT_TIME holds the first output time and the interval separated by a space,
-                ' e.g. "0 3600" gives first "0" and interval "3600". A value with no space makes
-                ' Substring throw, and Load reports a read error.
+                ' OUTPUT_TIME holds the first output time and the interval separated by a space or
+                ' a tab, e.g. "0 3600" gives first "0" and interval "3600". The space added at the
+                ' end makes a value with no separator, such as "0", give an empty interval.
+                auxStr = auxStr.Replace(ControlChars.Tab, " ") & " "
                 OutputOptions.txtHDFFirst.Text = auxStr.Substring(0, auxStr.IndexOf(" "))
                 OutputOptions.txtHDFDT.Text = Trim(auxStr.Substring(auxStr.IndexOf(" ")))
             End If

@@ -427,11 +427,12 @@ Public Class Surface
                             If ClientNumber = 1 Then
                                 .chkHDF.Checked = True
 
-                                ' OUTPUT_TIME is split the same way as DEFAULTVALUE. The text
-                                ' before the first space goes to the first instant and the rest to
-                                ' the interval.
+                                ' The text of OUTPUT_TIME before the first space or tab goes to
+                                ' the first instant and the rest to the interval, which a value
+                                ' with no separator leaves empty.
+                                ClientBuffer = ClientBuffer.Replace(ControlChars.Tab, " ") & " "
                                 .txtFirstInstant.Text = ClientBuffer.Substring(0, ClientBuffer.IndexOf(" "))
-                                .txtDTInstant.Text = ClientBuffer.Substring(ClientBuffer.IndexOf(" ") + 1)
+                                .txtDTInstant.Text = Trim(ClientBuffer.Substring(ClientBuffer.IndexOf(" ") + 1))
                             Else
                                 .chkHDF.Checked = False
                             End If
