@@ -140,6 +140,36 @@ Public Class MainTests
         Assert.Equal(0, Answers.Pending)
     End Sub
 
+    ' With its files ticked and its folder not, a deleted simulation takes every run's files; one
+    ' inserted afterwards gets an ID that no other has.
+    <Fact>
+    Public Sub DeletedSimulationTakesEveryRunsFilesAndLeavesNoIDTwice()
+        Dim Root As TreeNode = NewProject()
+        Dim First As TreeNode = InsertSimulation(Root)
+        InsertRun(First)
+        InsertRun(First)
+        InsertSimulation(Root)
+        Window.TreeView1.SelectedNode = First
+        Answers.Answer(Sub(F)
+                           With CType(F, RemoveItems)
+                               .chkDeleteFiles.Checked = True
+                               .chkDeleteDir.Checked = False
+                               .ButtonOK.PerformClick()
+                           End With
+                       End Sub)
+        Window.mnuDelete.PerformClick()
+        Assert.False(File.Exists(DataFile("Model_1.dat")) Or File.Exists(DataFile("Model_2.dat")))
+
+        Window.TreeView1.SelectedNode = Root
+        Answers.Answer(Sub(F)
+                           CType(F, Simulation).txtSimulationName.Text = "Third"
+                           CType(F, Simulation).ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuInsertSimulation.PerformClick()
+        Assert.Equal({2, 3}, (From Sim As Simulation In Main.Simulations Order By Sim.SimID Select Sim.SimID).ToArray())
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
     ' A cancelled delete changes nothing; after a delete, the pane's text goes to no other item.
     <Fact>
     Public Sub DeletedItemsGiveTheirDescriptionToNoOther()
@@ -227,6 +257,17 @@ Public Class MainTests
         Assert.Equal(1, GetRun(2).PrevID)
         Assert.Equal("Sim\data\first.dat", GetModule(1, 1).DataFile)
         Assert.True(GetModule(2, 3).InUse)
+        Assert.Equal(0, Answers.Pending)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyProjectFileOpens()
+        Dim Empty As String = Path.Combine(Folder, "Empty.moh")
+        File.WriteAllText(Empty, "")
+        Window.mnuRecent1.Text = Empty
+        Window.mnuRecent1.PerformClick()
+        Assert.Equal(Empty, Main.lProject.ProjectFile)
+        Assert.Equal(1, Window.TreeView1.Nodes.Count)
         Assert.Equal(0, Answers.Pending)
     End Sub
 
@@ -387,6 +428,20 @@ Public Class MainTests
         Expected.AddRange({"Set file=""" & Application.StartupPath & "\temp\Mohid.bat.end""", "echo.>>%file%", "pause"})
         Assert.Equal(Expected.ToArray(), File.ReadAllLines(Root & "Mohid.bat"))
         Assert.Equal({"FILE : Hydrodynamic_2.hdf5"}, File.ReadAllLines(Root & "Temp\NewDSD_1.dsd"))
+
+        ' With the output going to files, each run writes its own log.
+        Answers.Answer(Sub(F)
+                           Dim Dialog As ExecuteMohid = CType(F, ExecuteMohid)
+                           Dialog.TreeView1.Nodes(0).Nodes(0).Checked = True
+                           Dialog.TreeView1.Nodes(0).Nodes(0).Nodes(0).Checked = True
+                           Dialog.chkRunMohid.Checked = True
+                           Dialog.RadioFile.Checked = True
+                           Dialog.CheckLaunch.Checked = False
+                           Dialog.ButtonOK.PerformClick()
+                       End Sub)
+        Window.mnuLaunch.PerformClick()
+        Assert.Equal({"""water.exe"" > MessagesOutput.log", """water.exe"" >MessagesOutput_1.log"},
+                     File.ReadAllLines(Root & "Mohid.bat").Where(Function(Line) Line.StartsWith("""water.exe""")).ToArray())
         Assert.Equal(0, Answers.Pending)
     End Sub
 

@@ -36,11 +36,14 @@ Public Class TidalChartTests
         Model.Add("<EndTimeSerie>")
         File.WriteAllLines(ModelFolder & "m.srh", Model)
         WriteGauge("g.txt", -3, 27)
+        ' A gauge that ends inside the model window, with fewer rows than the model.
+        WriteGauge("short.txt", 0, 12)
         ' MODEL_PATH is wrong on purpose: the -a2= value must replace it.
         Dim Settings As String = Path.Combine(Folder, "tide.dat")
         File.WriteAllLines(Settings, {"MODEL_PATH : /nowhere/", "GAUGE_PATH : " & Folder & "/", "IMAGE_PATH : " & Folder & "/",
             "<BeginFile>", "NAME : One", "MODEL : m.srh", "GAUGE : g.txt", "IMAGE : one_", "<EndFile>",
-            "<BeginFile>", "NAME : Two", "MODEL : m.srh", "GAUGE : g.txt", "IMAGE : two_", "<EndFile>"})
+            "<BeginFile>", "NAME : Two", "MODEL : m.srh", "GAUGE : g.txt", "IMAGE : two_", "<EndFile>",
+            "<BeginFile>", "NAME : Three", "MODEL : m.srh", "GAUGE : short.txt", "IMAGE : three_", "<EndFile>"})
 
         Dim Info As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MohidTidalGaugeCharts.exe"), "-a1=" & Settings & " -a2=" & ModelFolder)
         Info.UseShellExecute = False
@@ -51,7 +54,7 @@ Public Class TidalChartTests
             Assert.True(Program.ExitCode = 0, Errors)
         End Using
 
-        For Each Name As String In {"one_20050307.gif", "two_20050307.gif"}
+        For Each Name As String In {"one_20050307.gif", "two_20050307.gif", "three_20050307.gif"}
             ' The series are the only coloured pixels: text, grid and frame are grey.
             Dim Coloured As Integer = 0
             Using Picture As New Bitmap(Path.Combine(Folder, Name))
@@ -77,5 +80,10 @@ Public Class TidalChartTests
         Assert.Equal(CSng(2 + Math.Sin(0)), Gauge.TideData(1), 3)
         Assert.Equal(CSng(2 + Math.Sin(1.5)), Gauge.TideData(4), 3)
         Assert.Equal(New Single() {0, 0, 1, 2, 3}, Gauge.TimeHours)
+
+        ' A window across a month's end, on a file that ends before the window does.
+        Gauge = New Mohid_TidalGaugeCharts.ReadGaugePrevTimeSerie(WriteGauge("g.txt", 596, 602), Start.AddHours(598), Start.AddHours(603))
+        Assert.Equal(Start.AddHours(602), Gauge.DateTime(5))
+        Assert.Equal(New Single() {0, 0, 1, 2, 3, 4}, Gauge.TimeHours)
     End Sub
 End Class

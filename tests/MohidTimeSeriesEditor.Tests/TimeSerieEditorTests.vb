@@ -102,6 +102,22 @@ Public Class TimeSerieEditorTests
         End Using
     End Sub
 
+    ' Of two properties with one name, the later one checked plots its own column.
+    <Fact>
+    Public Sub PropertiesOfOneNamePlotTheirOwnColumns()
+        File.WriteAllLines(Serie, File.ReadAllLines(Serie).Select(Function(Line) Line.Replace("salinity", "level")))
+        Run("OpenFile", Serie)
+        Editor.ChkProperties.SetItemChecked(2, True)
+        Run("btnGraph_Click", Editor.btnGraph, EventArgs.Empty)
+
+        ' Mono's list ticks the earlier item of the same name too, so the last series is the one ticked.
+        Dim Last As Integer = Editor.ChkProperties.CheckedItems.Count - 1
+        Using Graph As TimeSerieGraph = Application.OpenForms.OfType(Of TimeSerieGraph)().Single()
+            Dim Data = CType(Internal(Graph.ChartSpace1.Charts(0).SeriesCollection(Last), "Data"), Dictionary(Of Integer, Double()))
+            Assert.Equal(New Double() {30, 30.25, 30.5, 30.75, 31}, Data(3))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ExitEndsTheProgram()
         Using Program As Process = Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MohidTimeSeriesEditor.Tests.exe"), """" & Serie & """")
