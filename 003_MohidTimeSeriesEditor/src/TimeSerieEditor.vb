@@ -70,7 +70,7 @@ Public Class TimeSerieEditor
             .Clear()
             .Charts.Add()
             Dim ch As Object = .Constants
-            .Charts(0).Type = CType(25, OWC10.ChartChartTypeEnum)
+            .Charts(0).Type = OWC10.ChartChartTypeEnum.chChartTypeScatterLine
             .Charts(0).Axes(0).HasTitle = True
             .Charts(0).Axes(1).HasTitle = True
             Dim ChkCount As Integer = ChkProperties.CheckedItems.Count
@@ -113,7 +113,7 @@ Public Class TimeSerieEditor
                         Next
                         .Charts(0).Axes(1).Title.Caption = "Time [seconds]"
                 End Select
-                .Charts(0).SeriesCollection(j).SetData(CType(4, OWC10.ChartDimensionsEnum), ch.chdataliteral, XPoints)
+                .Charts(0).SeriesCollection(j).SetData(OWC10.ChartDimensionsEnum.chDimXValues, ch.chdataliteral, XPoints)
                 Dim ColNumber As Integer = 7
                 Dim ChkItem As Object
                 ' The column is found by counting list items, starting from 7. For example, a
@@ -127,7 +127,7 @@ Public Class TimeSerieEditor
                 For i = 0 To TimeSerieSize - 1
                     YPoints(i) = ModelData(i + 1, ColNumber)
                 Next
-                .Charts(0).SeriesCollection(j).SetData(CType(3, OWC10.ChartDimensionsEnum), ch.chDataLiteral, YPoints)
+                .Charts(0).SeriesCollection(j).SetData(OWC10.ChartDimensionsEnum.chDimYValues, ch.chDataLiteral, YPoints)
                 .Charts(0).Axes(0).Title.Caption = "Y Values"
                 j = j + 1
             Next

@@ -2,8 +2,8 @@ namespace OWC10
 {
     /// <summary>
     /// Enums of the chart interfaces. Only the members that the suite names are listed; a value is
-    /// given where the callers fix it (the chart editor passes 25 where the tide charts name
-    /// chChartTypeScatterLine, and 4 and 3 where they name chDimXValues and chDimYValues).
+    /// given where the callers fix it (the chart editor's chart type 25 and its dimensions 4 and 3
+    /// are the tide charts' chChartTypeScatterLine, chDimXValues and chDimYValues).
     /// </summary>
     public enum ChartChartTypeEnum
     {
