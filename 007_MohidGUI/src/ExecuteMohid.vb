@@ -443,16 +443,16 @@ Public Class ExecuteMohid
 
     ''' <summary>
     ''' Depth-first walk from a top-level node, first called with TreeLevel 1. Checked run nodes
-    ''' (TreeType 3) get a Nomfich file and a RunsToExecute entry in visit order, and that order
+    ''' (TypeData) get a Nomfich file and a RunsToExecute entry in visit order, and that order
     ''' fixes the grouping in ButtonOK_Click. TreeLevel grows only when entering a child simulation
-    ''' node (TreeType 2).
+    ''' node (TypeSimulation).
     ''' </summary>
     Private Sub IterateThroughTree(ByVal CurNode As myTreeNode, ByVal TreeLevel As Integer, Optional ByVal TreeFile As Mohid_Base.OutData = Nothing)
         'Write Current Node to Tree information
         If Not IsNothing(TreeFile) Then
             ' An unchecked simulation node prunes its subtree only when a tree file is being
             ' written. With TreeFile Nothing, checked runs beneath it are still collected.
-            If CurNode.TreeType = 2 Then
+            If CurNode.TreeType = myTreeNode.TypeSimulation Then
                 If CurNode.Checked Then
                     WriteTreeFile(CurNode.SimulationID, TreeFile, TreeLevel)
                 Else
@@ -461,7 +461,7 @@ Public Class ExecuteMohid
             End If
         End If
 
-        If CurNode.TreeType = 3 And CurNode.Checked = True Then
+        If CurNode.TreeType = myTreeNode.TypeData And CurNode.Checked = True Then
             'Does not make sense to create NOMFICHS if you do not want to run the this RUN
             WriteNomFichs(CurNode.SimulationID, CurNode.RunID)
 
@@ -475,7 +475,7 @@ Public Class ExecuteMohid
         'Iterate through child nodes
         Do Until IsNothing(CurChild)
             'If Nextnode is of Simulation Type then increase Tree Level before continuing
-            If CurChild.TreeType = 2 Then
+            If CurChild.TreeType = myTreeNode.TypeSimulation Then
                 IterateThroughTree(CurChild, TreeLevel + 1, TreeFile)
             Else
                 IterateThroughTree(CurChild, TreeLevel, TreeFile)
@@ -649,7 +649,7 @@ Public Class ExecuteMohid
             ParentNode = CType(TempNode.Parent, myTreeNode)
 
             Do Until IsNothing(ParentNode)
-                If ParentNode.TreeType = 2 Then ParentNode.Checked = True
+                If ParentNode.TreeType = myTreeNode.TypeSimulation Then ParentNode.Checked = True
                 ParentNode = CType(ParentNode.Parent, myTreeNode)
             Loop
         End If
@@ -698,7 +698,7 @@ Public Class ExecuteMohid
 
         ' The operational settings buttons read SelectedNode's SimulationID, so they are enabled
         ' only for simulation nodes.
-        If TempNode.TreeType = 2 Then
+        If TempNode.TreeType = myTreeNode.TypeSimulation Then
             Me.GroupBoxOperational.Enabled = True
             If Me.CheckMPI.Checked Then
                 Me.btnMPISetttings.Enabled = True
@@ -760,7 +760,7 @@ Public Class ExecuteMohid
         SelNode = CType(Me.TreeView1.SelectedNode, myTreeNode)
 
         If Not IsNothing(SelNode) Then
-            If Me.CheckMPI.Checked And SelNode.TreeType = 2 Then
+            If Me.CheckMPI.Checked And SelNode.TreeType = myTreeNode.TypeSimulation Then
                 Me.btnMPISetttings.Enabled = True
             End If
         End If

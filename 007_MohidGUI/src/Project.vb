@@ -6,7 +6,7 @@ Public Class Project
 
     Public Description As String = "Comments go here"           ' Data Container
     Public ID As Integer
-    Public TNode As New myTreeNode(1, 0, 0, "Project")
+    Public TNode As New myTreeNode(myTreeNode.TypeProject, 0, 0, "Project")
     ' --------------------------------------------------------------------------
 
     Public ProjectName As String = ""                           ' Data Container

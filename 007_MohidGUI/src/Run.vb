@@ -31,7 +31,7 @@ Public Class Run
         RegisterModules(ID, SetActiveState, SimType)
     End Sub
 
-    Public TNode As New myTreeNode(3, 0, 0, "Run")
+    Public TNode As New myTreeNode(myTreeNode.TypeData, 0, 0, "Run")
     Public RunID As Integer
     Public SimDir As String
     Public PrevID As Integer

@@ -20,7 +20,7 @@ Partial Public Class Simulation
     Public SimID As Integer
     Public PrevID As Integer
     Public SimDir As String
-    Public TNode As New myTreeNode(2, 0, 0, "Simulation")
+    Public TNode As New myTreeNode(myTreeNode.TypeSimulation, 0, 0, "Simulation")
 
     Public Runs As New Collection()
 
