@@ -22,15 +22,15 @@ Public Class MM5
     ''' </summary>
     Public Sub SaveData(ByVal File As OutData)
         If MM5Original.File = vbNullString Then
-            MsgBox("Please define original MM5 file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define original MM5 file.", MsgBoxStyle.OKOnly, "Missing file")
             Exit Sub
         End If
         If MM5Grid.File = vbNullString Then
-            MsgBox("Please define name to new MM5 grid file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define name to new MM5 grid file.", MsgBoxStyle.OKOnly, "Missing file")
             Exit Sub
         End If
         If MM5Output.File = vbNullString Then
-            MsgBox("Please define output HDF5 file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define output HDF5 file.", MsgBoxStyle.OKOnly, "Missing file")
             Exit Sub
         End If
         ' Blank lines and begin/end markers keep this block apart from other blocks in the same
@@ -47,19 +47,19 @@ Public Class MM5
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         If MM5Original.File = vbNullString Then
-            MsgBox("Please define original MM5 file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define original MM5 file.", MsgBoxStyle.OKOnly, "Missing file")
             ' ButtonOK carries DialogResult OK, so without this the dialog would close as accepted
             ' with a file missing.
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
         If MM5Grid.File = vbNullString Then
-            MsgBox("Please define name to new MM5 grid file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define name to new MM5 grid file.", MsgBoxStyle.OKOnly, "Missing file")
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
         If MM5Output.File = vbNullString Then
-            MsgBox("Please define output HDF5 file.", 0 + 0 + 0, "Missing file")
+            MsgBox("Please define output HDF5 file.", MsgBoxStyle.OKOnly, "Missing file")
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
