@@ -14,12 +14,12 @@ Public Class ReadGaugePrevTimeSerie
         Dim ReadInputFiles As Mohid_Base.EnterData
         Dim NumberOfColumns, BufferLineNumberBegin, BufferLineNumberEnd, BufferLineActual As Integer
         Dim BufferLine, ErrorMessage As String
-        Dim TemporaryDateTime() As Single
+        Dim TemporaryTideData() As Single
         Dim BufferLineItems() As Single
-        Dim temporary_DateTime() As System.DateTime
+        Dim TemporaryDateTime() As System.DateTime
         Dim FlagAux As Boolean = True
         Dim nCount, nFirst, nLast, iHour, iMinute, iSecond As Integer
-        Dim Year, Month, Day, yMinute As Integer
+        Dim Year, Month, Day, iMillisecond As Integer
         Dim TimeSeries As System.DateTime
 
         ReadInputFiles = New Mohid_Base.EnterData(FileName)
@@ -44,8 +44,8 @@ Public Class ReadGaugePrevTimeSerie
                 Exit Sub
             End If
 
+            ReDim TemporaryTideData(BufferLineNumberEnd - BufferLineNumberBegin - 1)
             ReDim TemporaryDateTime(BufferLineNumberEnd - BufferLineNumberBegin - 1)
-            ReDim temporary_DateTime(BufferLineNumberEnd - BufferLineNumberBegin - 1)
 
             nCount = 0
 
@@ -62,9 +62,9 @@ Public Class ReadGaugePrevTimeSerie
                 iMinute = Int(BufferLineItems(5))
                 iSecond = Int(BufferLineItems(6))
                 ' The fractional seconds become milliseconds, e.g. 12.5 gives 12 s and 500 ms.
-                yMinute = Int((BufferLineItems(6) - Int(BufferLineItems(6))) * 1000)
+                iMillisecond = Int((BufferLineItems(6) - Int(BufferLineItems(6))) * 1000)
 
-                TimeSeries = New System.DateTime(Year, Month, Day, iHour, iMinute, iSecond, yMinute)
+                TimeSeries = New System.DateTime(Year, Month, Day, iHour, iMinute, iSecond, iMillisecond)
 
                 ' Both window ends are inclusive. Rows must be in time order, because nFirst is
                 ' the first match and reading stops at the first row past EndDate.
@@ -73,8 +73,8 @@ Public Class ReadGaugePrevTimeSerie
                         FlagAux = False
                         nFirst = BufferLineActual
                     End If
-                    temporary_DateTime(BufferLineActual) = TimeSeries
-                    TemporaryDateTime(BufferLineActual) = BufferLineItems(7)
+                    TemporaryDateTime(BufferLineActual) = TimeSeries
+                    TemporaryTideData(BufferLineActual) = BufferLineItems(7)
                     nCount = nCount + 1
                     nLast = BufferLineActual
                 End If
@@ -96,8 +96,8 @@ Public Class ReadGaugePrevTimeSerie
             ReDim TimeHours(nCount)
             ReDim TimeDays(nCount)
             For BufferLineActual = 1 To nCount
-                TideData(BufferLineActual) = TemporaryDateTime(nFirst - 1 + BufferLineActual)
-                DateTime(BufferLineActual) = temporary_DateTime(nFirst - 1 + BufferLineActual)
+                TideData(BufferLineActual) = TemporaryTideData(nFirst - 1 + BufferLineActual)
+                DateTime(BufferLineActual) = TemporaryDateTime(nFirst - 1 + BufferLineActual)
                 ' Hours since the first sample, taken from the full date and time difference. A
                 ' sample at 06:30 on the same day as a 00:00 start gives 6.5.
                 TimeHours(BufferLineActual) = CSng((DateTime(BufferLineActual) - DateTime(1)).TotalHours)
