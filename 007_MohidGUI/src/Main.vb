@@ -769,11 +769,7 @@ Public Class Main
             ' another instance holding its lock. The failure is reported and the project is not
             ' loaded.
             Dim AFS As New System.IO.FileStream(lProject.ProjectFile, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None)
-            If AFS.Length = 0 Then
-                AFS.Close()
-            Else
-                AFS.Close()
-            End If
+            AFS.Close()
         Catch Ex
             LockError = True
             MsgBox(Ex.Message)
