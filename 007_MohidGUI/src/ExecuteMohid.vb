@@ -59,7 +59,8 @@ Public Class ExecuteMohid
 
         SelectedItems = 0
 
-        ' Item(0) would throw when the tree has no top-level nodes, so it is read only when one exists.
+        ' Item(0) would throw when the tree has no top-level nodes, so it is read only when one
+        ' exists.
         If Me.TreeView1.Nodes.Count > 0 Then TempNode = CType(Me.TreeView1.Nodes.Item(0), myTreeNode)
 
         Do Until IsNothing(TempNode)
