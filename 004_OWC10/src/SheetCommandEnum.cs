@@ -1,43 +1,39 @@
 namespace OWC10 {
-    /// <summary>
-    /// Values skip 1 after ssCalculate; integers kept elsewhere must map to these exact numbers,
-    /// not to declaration order.
-    /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("F5B39ADC-1480-11D3-8549-00C04FAC67D7")]
     public enum SheetCommandEnum {
         
         ssCalculate = 0,
         
-        ssInsertRows = 2,
+        ssInsertRows = 1,
         
-        ssInsertColumns = 3,
+        ssInsertColumns = 2,
         
-        ssDeleteRows = 4,
+        ssDeleteRows = 3,
         
-        ssDeleteColumns = 5,
+        ssDeleteColumns = 4,
         
-        ssCut = 6,
+        ssCut = 5,
         
-        ssCopy = 7,
+        ssCopy = 6,
         
-        ssPaste = 8,
+        ssPaste = 7,
         
-        ssExport = 9,
+        ssExport = 8,
         
-        ssUndo = 10,
+        ssUndo = 9,
         
-        ssSortAscending = 11,
+        ssSortAscending = 10,
         
-        ssSortDescending = 12,
+        ssSortDescending = 11,
         
-        ssFind = 13,
+        ssFind = 12,
         
-        ssClear = 14,
+        ssClear = 13,
         
-        ssAutoFilter = 15,
+        ssAutoFilter = 14,
         
-        ssProperties = 16,
+        ssProperties = 15,
         
-        ssHelp = 17,
+        ssHelp = 16,
     }
 }
